@@ -1,0 +1,525 @@
+Imports System
+
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+#Region "Local Variables"
+
+    ''' <summary>
+    ''' Raw saved settings of one redirected port, kept as colon-separated strings and parsed only
+    ''' when shown or loaded.
+    ''' </summary>
+    Private Structure vCom
+        Dim regMainKey As String
+        Dim connType As String   ' Server | Client | UDP
+        Dim netSettings As String
+        Dim portSettings As String
+        Dim protocolSettings As String
+        Dim proxySettings As String
+        Dim securitySettings As String
+        Dim signLines As String
+    End Structure
+#End Region
+
+    ''' <summary>
+    ''' Builds a UDP port object from the raw strings. Each section is read only if it splits into
+    ''' at least two colon fields; otherwise the object keeps the clsCom defaults. Example:
+    ''' "real:COM3:9600,N,8,1,X:1" gives Name COM3, baud 9600, "No parity", 8 data bits, 1 stop bit,
+    ''' "Xon/Xoff" and baud emulation on.
+    ''' </summary>
+    Private Function GetUdpCOM(ByVal cPort As vCom) As clsUdpCom
+
+        Dim thisCom As New clsUdpCom
+        Dim StrTmp() As String
+        thisCom.ConnectionType = "UDP"
+
+        Dim netArgs As String = cPort.netSettings
+        Dim portArgs As String = cPort.portSettings
+        Dim protocolArgs As String = cPort.protocolSettings
+        Dim proxyArgs As String = cPort.proxySettings
+        Dim securityArgs As String = cPort.securitySettings
+        Dim signLines As String = cPort.signLines
+
+
+        StrTmp = Split(portArgs, ":")
+        If StrTmp.Length > 1 Then
+
+            ' The port kind is matched case-insensitively. Any other kind leaves isVirtual at its
+            ' default True and the name unset.
+            If StrTmp(0).ToLower = "real" Then
+                thisCom.isVirtual = False
+
+                If StrTmp.Length > 1 Then thisCom.Name = StrTmp(1)
+
+                If StrTmp.Length > 2 Then
+
+                    Dim TmpFirst() As String = Split(StrTmp(2), ",")
+                    ' The serial line needs at least baud and parity; a lone baud value sets
+                    ' nothing.
+                    If TmpFirst.Length > 1 Then
+                        thisCom.BaudRate = TmpFirst(0)
+                        If TmpFirst.Length > 1 Then
+                            ' An unknown parity letter leaves Parity as it was (empty by default),
+                            ' while an unknown or missing flow letter falls back to "None".
+                            Select Case TmpFirst(1)
+                                Case "N"
+                                    thisCom.Parity = "No parity"
+                                Case "O"
+                                    thisCom.Parity = "Odd"
+                                Case "E"
+                                    thisCom.Parity = "Even"
+                                Case "M"
+                                    thisCom.Parity = "Mark"
+                                Case "S"
+                                    thisCom.Parity = "Space"
+                            End Select
+                        End If
+                        If TmpFirst.Length > 2 Then thisCom.DateBits = TmpFirst(2)
+                        If TmpFirst.Length > 3 Then thisCom.StopBits = TmpFirst(3)
+                        If TmpFirst.Length > 4 Then
+                            Select Case TmpFirst(4)
+                                Case "X"
+                                    thisCom.FlowControl = "Xon/Xoff"
+                                Case "P"
+                                    thisCom.FlowControl = "Hardware"
+                                Case Else
+                                    thisCom.FlowControl = "None"
+                            End Select
+                        Else
+                            thisCom.FlowControl = "None"
+                        End If
+                    End If
+
+                End If
+
+                ' Any value other than "0" turns baud emulation on, including an empty field.
+                If StrTmp.Length > 3 Then thisCom.isBaudEmulation = IIf(StrTmp(3) = "0", False, True)
+
+            ElseIf StrTmp(0).ToLower = "virtual" Then
+                thisCom.isVirtual = True
+
+                If StrTmp.Length > 1 Then thisCom.Name = StrTmp(1)
+
+                ' Virtual ports have no serial line settings, so the emulation flag sits in the
+                ' third field.
+                thisCom.isBaudEmulation = IIf(StrTmp(2) = "0", False, True)
+            End If
+
+        End If
+
+        ' UDP network text is "remote host:remote port:local port". DisableNagle is always False
+        ' for UDP.
+        StrTmp = Split(netArgs, ":")
+        If StrTmp.Length > 1 Then
+
+            thisCom.RemoteHost = StrTmp(0)
+            thisCom.RemotePort = StrTmp(1)
+            thisCom.DisableNagle = False
+            thisCom.LocalPort = StrTmp(2)
+
+        End If
+
+        ' Fields are protocol, pause, access right and pause type. The numeric ones convert
+        ' implicitly to Short, and non-numeric text throws.
+        StrTmp = Split(protocolArgs, ":")
+        If StrTmp.Length > 1 Then
+
+            thisCom.Protocol = StrTmp(0)
+            thisCom.Pause = StrTmp(1)
+            thisCom.AccessRight = StrTmp(2)
+            thisCom.PauseType = StrTmp(3)
+
+        End If
+
+        ' Six signal line values, in the order DSR, CTS, CD for set 0 and then set 1. Set 2 keeps
+        ' its default of 1.
+        StrTmp = Split(signLines, ":")
+        If StrTmp.Length > 1 Then
+
+            thisCom.DSR0 = StrTmp(0)
+            thisCom.CTS0 = StrTmp(1)
+            thisCom.CD0 = StrTmp(2)
+            thisCom.DSR1 = StrTmp(3)
+            thisCom.CTS1 = StrTmp(4)
+            thisCom.CD1 = StrTmp(5)
+
+        End If
+
+        Return thisCom
+    End Function
+
+    ''' <summary>
+    ''' Adds one port under rootNode. ModifyTvNode later addresses these children by index, so any
+    ''' node added, removed or moved here must be matched there.
+    ''' </summary>
+    Private Sub AddTvNode(ByVal rootNode As TreeNode, ByVal com As vCom)
+
+        ' Port text without a colon has no name field, so the user is told and no node is added.
+        If InStr(com.portSettings, ":") > 0 Then
+            Dim str As String = Split(com.portSettings, ":")(1)
+            Dim StrTmp() As String
+            Dim newNode As TreeNode
+            Dim subNode As New TreeNode
+
+            newNode = rootNode.Nodes.Add(com.regMainKey)
+
+
+            ' An empty port name is shown as "0" and always reported as created. The Tag stores
+            ' the shown name, so it is "0" here.
+            If str.Length = 0 Then
+                str = "0"
+                subNode = newNode.Nodes.Add("Local " + str + " [" + Replace(com.portSettings, ":" + str, "") + "]")
+                subNode.Nodes.Add("Port status: Created")
+            Else
+                subNode = newNode.Nodes.Add("Local " + str + " [" + Replace(com.portSettings, ":" + str, "") + "]")
+                If isComIn(str, comsInSys) Then
+                    subNode.Nodes.Add("Port status: Created")
+                Else
+                    subNode.Nodes.Add("Port status: Not created")
+                End If
+            End If
+
+
+            subNode.Tag = str
+
+            ' make sub nodes
+            Select Case com.connType.ToLower
+                Case "server"
+                    ' 5 subNodes + 2
+                    ' Local [com port]
+                    '       Port status : State
+                    ' Local TCP Port : (0-65535)
+                    ' 
+                    newNode.Tag = "Server"
+                    ' Server network text has the TCP port in field 1. Server children are 1 TCP
+                    ' port, 2 net status, 3 protocol, 4 maximum clients and 5 active connections.
+                    StrTmp = Split(com.netSettings, ":")
+                    If StrTmp.Length > 1 Then
+                        newNode.Nodes.Add("Local TCP Port: " & StrTmp(1))
+                        If mPort < CUShort(StrTmp(1)) Then mPort = StrTmp(1)
+                        newNode.Nodes.Add("Net status: Disconnected")
+                        StrTmp = Split(com.protocolSettings, ":")
+                        If StrTmp.Length > 1 Then
+                            newNode.Nodes.Add("Protocol: " & StrTmp(0))
+                        Else
+                            newNode.Nodes.Add("Protocol: Unknown")
+                        End If
+                        ' Maximum clients comes from the third protocol field.
+                        If StrTmp.Length > 1 Then
+                            newNode.Nodes.Add("Maximum client connections: " & StrTmp(2))
+                        Else
+                            newNode.Nodes.Add("Maximum client connections: 0")
+                        End If
+
+                        newNode.Nodes.Add("Active connections: 0") ' readOnly
+                    End If
+                Case "client"
+                    ' 4 subNodes + n
+                    ' Local [com port]
+                    '      Port status : State
+                    ' Connectedto  n from m
+                    ' host.1:port1 : state
+                    ' host.n:portn : state
+                    ' Protocol : protocol
+                    newNode.Tag = "Client"
+                    ' Client network text holds one "host:port" entry per line. The count in the
+                    ' label includes every line, even lines without a colon.
+                    StrTmp = Split(com.netSettings, vbNewLine)
+
+                    Dim i As Integer
+                    subNode = newNode.Nodes.Add("Connected to 0 from " & StrTmp.Length)
+                    For i = 0 To StrTmp.Length - 1
+                        ' IndexOf > 0 skips lines that start with a colon, so an entry needs a
+                        ' host before the port.
+                        If StrTmp(i).IndexOf(":") > 0 Then
+                            Dim subst() As String = Split(StrTmp(i), ":")
+                            If subst.Length > 0 Then
+                                subNode.Nodes.Add(subst(0) + ":" + subst(1) + " - Disconnected")
+                                If mPort < CUShort(subst(1)) Then mPort = subst(1)
+                            End If
+                        End If
+                    Next
+
+                    StrTmp = Split(com.protocolSettings, ":")
+                    If StrTmp.Length > 1 Then
+                        newNode.Nodes.Add("Protocol: " & StrTmp(0))
+                    Else
+                        newNode.Nodes.Add("Protocol: Unknown")
+                    End If
+
+                Case "udp"
+                    ' 5 subNodes + 2
+                    ' Local [com port]
+                    '       Port status : State
+                    ' Server : server
+                    ' Listen : listen
+                    ' Net status : udp
+                    ' Protocol : protocol
+                    newNode.Tag = "UDP"
+                    ' UDP children are 1 server address, 2 listening port, 3 net status and 4
+                    ' protocol. Net status is fixed at Connected.
+                    StrTmp = Split(com.netSettings, ":")
+                    If StrTmp.Length > 1 Then
+                        newNode.Nodes.Add("Server address: " & StrTmp(0) & ":" & StrTmp(1))
+                        If mPort < CUShort(StrTmp(1)) Then mPort = StrTmp(1)
+                        newNode.Nodes.Add("Listening port: " & StrTmp(2))
+                    Else
+                        newNode.Nodes.Add("Server address: Unknown")
+                        newNode.Nodes.Add("Listening port: Unknown")
+                    End If
+
+                    newNode.Nodes.Add("Net status: Connected")
+
+                    StrTmp = Split(com.protocolSettings, ":")
+                    If StrTmp.Length > 1 Then
+                        newNode.Nodes.Add("Protocol: " & StrTmp(0))
+                    Else
+                        newNode.Nodes.Add("Protocol: Unknown")
+                    End If
+
+            End Select
+
+            ' Encryption: enc
+            '    Authorization : aut
+            StrTmp = Split(com.securitySettings, ":")
+            ' Security text is "encryption:authorization", and a non-empty field turns that
+            ' feature on. Example: ":x" shows encryption disabled and authorization enabled.
+            If StrTmp.Length > 1 Then
+                If StrTmp(0).Length > 0 Then
+                    newNode.Nodes.Add("Encryption: Enabled")
+                Else
+                    newNode.Nodes.Add("Encryption: Disabled")
+                End If
+                If StrTmp(1).Length > 0 Then
+                    newNode.Nodes.Add("Authorization: Enabled")
+                Else
+                    newNode.Nodes.Add("Authrization: Disabled")
+                End If
+            Else
+                newNode.Nodes.Add("Encryption: Disabled")
+                newNode.Nodes.Add("Authorization: Disabled")
+            End If
+
+            ' Traffic counters start at zero. ModifyTvNode leaves these last two nodes alone.
+            newNode.Nodes.Add("Sent: 0 Bytes") ' readOnly
+            newNode.Nodes.Add("Received: 0 Bytes") ' readOnly
+
+        Else
+            MessageBox.Show("Read settings of " + com.regMainKey + " error ocurrs.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Rewrites the text of a node built by AddTvNode in place. The indices assume the node was
+    ''' built with the same connection type, so a change of type needs the node rebuilt.
+    ''' </summary>
+    Private Sub ModifyTvNode(ByVal rootNode As TreeNode, ByVal Com As vCom)
+
+        If InStr(Com.portSettings, ":") > 0 Then
+
+            Dim str As String = Split(Com.portSettings, ":")(1)
+            Dim j As Short = 0
+            Dim StrTmp() As String
+
+            rootNode.Text = Com.regMainKey
+
+            ' Local [comport] : portname
+            '       Port status: Created or not
+
+            rootNode.Tag = Com.connType
+
+            ' The Tag is set before the empty-name substitution, so an empty name stays empty in
+            ' the Tag here.
+            rootNode.Nodes(0).Tag = str
+            If str.Length = 0 Then
+                str = "0"
+                rootNode.Nodes(0).Text = "Local " + str + " [" + Replace(Com.portSettings, ":" + str, "") + "]"
+                rootNode.Nodes(0).Nodes(0).Text = "Port status: Created"
+            Else
+                rootNode.Nodes(0).Text = "Local " + str + " [" + Replace(Com.portSettings, ":" + str, "") + "]"
+                If isComIn(str, comsInSys) Then
+                    rootNode.Nodes(0).Nodes(0).Text = "Port status: Created"
+                Else
+                    rootNode.Nodes(0).Nodes(0).Text = "Port status: Not Created"
+                End If
+            End If
+            
+            Select Case Com.connType.ToLower
+                Case "server"
+
+
+                    ' Local TCP Port : (0-65535)
+                    ' 
+                    StrTmp = Split(Com.netSettings, ":")
+                    If StrTmp.Length > 0 Then
+                        rootNode.Nodes(1).Text = "Local TCP Port: " & StrTmp(1)
+                    End If
+                    StrTmp = Split(Com.protocolSettings, ":")
+                    If StrTmp.Length > 0 Then
+                        rootNode.Nodes(3).Text = "Protocol: " & StrTmp(0)
+                    Else
+                        rootNode.Nodes(3).Text = "Protocol: Unknown"
+                    End If
+                    ' The second protocol field decides the shown server state: "1" shows
+                    ' Disconnected, and anything else shows Listening.
+                    rootNode.Nodes(2).Text = "Net status: " & IIf(StrTmp(1) = "1", "Disconnected", "Listening")
+
+                    If StrTmp.Length > 1 Then
+                        rootNode.Nodes(4).Text = "Maximum client connections: " & StrTmp(2)
+                    Else
+                        rootNode.Nodes(4).Text = "Maximum client connections: 0"
+                    End If
+
+                    rootNode.Nodes(5).Text = "Active connections: 0" ' readOnly
+                    ' j is the index of the last type-specific child, and encryption and
+                    ' authorization are written at j + 1 and j + 2. For a server that is 6 and 7.
+                    j = 5
+                Case "client"
+
+                    StrTmp = Split(Com.netSettings, vbNewLine)
+                    rootNode.Nodes(1).Text = "Connected to 0 from " & StrTmp.Length
+                    ' The host list is cleared and rebuilt so it stays in step when entries were
+                    ' added or removed.
+                    rootNode.Nodes(1).Nodes.Clear()
+                    Dim i As Integer
+                    For i = 0 To StrTmp.Length - 1
+                        If StrTmp(i).IndexOf(":") > 0 Then
+                            Dim subst() As String = Split(StrTmp(i), ":")
+                            If subst.Length > 0 Then
+                                rootNode.Nodes(1).Nodes.Add(subst(0) + ":" + subst(1) + " - Disconnected")
+                            End If
+                        End If
+                    Next
+
+                    StrTmp = Split(Com.protocolSettings, ":")
+                    If StrTmp.Length > 1 Then
+                        rootNode.Nodes(2).Text = "Protocol: " & StrTmp(0)
+                    Else
+                        rootNode.Nodes(2).Text = "Protocol: Unknown"
+                    End If
+                    j = 2
+                Case "udp"
+
+                    StrTmp = Split(Com.netSettings, ":")
+                    If StrTmp.Length > 1 Then
+                        rootNode.Nodes(1).Text = "Server address: " & StrTmp(0) & ":" & StrTmp(1)
+                    Else
+                        rootNode.Nodes(1).Text = "Server address: Unknown"
+                    End If
+                    rootNode.Nodes(2).Text = "Listening port: " & StrTmp(2)
+                    rootNode.Nodes(3).Text = "Net status: Connected"
+
+                    StrTmp = Split(Com.protocolSettings, ":")
+                    If StrTmp.Length > 1 Then
+                        rootNode.Nodes(4).Text = "Protocol: " & StrTmp(0)
+                    Else
+                        rootNode.Nodes(4).Text = "Protocol: Unknown"
+                    End If
+                    j = 4
+
+            End Select
+
+            ' Encryption: enc
+            '    Authorization : Enabled or Disabled
+            StrTmp = Split(Com.securitySettings, ":")
+            If StrTmp.Length > 1 Then
+                j += 1
+                If StrTmp(0).Length > 0 Then
+                    rootNode.Nodes(j).Text = "Encryption: Enabled"
+                Else
+                    rootNode.Nodes(j).Text = "Encryption: Disabled"
+                End If
+                If StrTmp(1).Length > 0 Then
+                    j += 1
+                    rootNode.Nodes(j).Text = "Authorization: Enabled"
+                Else
+                    j += 1
+                    rootNode.Nodes(j).Text = "Authrization: Disabled"
+                End If
+
+            Else
+                j += 1
+                rootNode.Nodes(j).Text = "Encryption: Disabled"
+                j += 1
+                rootNode.Nodes(j).Text = "Authorization: Disabled"
+            End If
+        Else
+            MessageBox.Show("Read settings of " + Com.regMainKey + " error ocurrs.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Each entry starts with the local time in the current culture format and ends its own line.
+    ''' </summary>
+    Private Sub WriteLog(ByVal msg As String)
+        rtbLog.AppendText(Now.ToString + " : " + msg + vbNewLine)
+    End Sub
+
+    Private Sub chkLocalPort_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If chkLocalPort.Checked Then
+            txtLocalPort.Enabled = True
+        Else
+            txtLocalPort.Enabled = False
+        End If
+    End Sub
+
+    Private Sub chkLocalPort2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If chkLocalPort2.Checked Then
+            txtLocalPort2.Enabled = True
+        Else
+            txtLocalPort2.Enabled = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Disabling the checkbox also disables its text box. Enabling it again leaves the box disabled
+    ''' until the check state changes.
+    ''' </summary>
+    Private Sub chkLocalPort_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If Not chkLocalPort.Enabled Then
+            txtLocalPort.Enabled = False
+        End If
+    End Sub
+
+    Private Sub chkLocalPort2_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If Not chkLocalPort2.Enabled Then
+            txtLocalPort2.Enabled = False
+        End If
+    End Sub
+
+    Private Sub chkNoAct_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If chkNoAct.Checked Then
+            numNoAct.Enabled = True
+        Else
+            numNoAct.Enabled = False
+        End If
+    End Sub
+
+    Private Sub chkNoAct2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If chkNoAct2.Checked Then
+            numNoAct2.Enabled = True
+        Else
+            numNoAct2.Enabled = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same rule for numNoAct: it stays disabled after the checkbox is enabled again, until the
+    ''' check state changes.
+    ''' </summary>
+    Private Sub chkNoAct_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If Not chkNoAct.Enabled Then
+            numNoAct.Enabled = False
+        End If
+    End Sub
+
+    Private Sub chkNoAct2_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If Not chkNoAct2.Enabled Then
+            numNoAct2.Enabled = False
+        End If
+    End Sub
+End Class

@@ -287,12 +287,12 @@ Partial Public Class frmMain
                     WriteLog("Add " & strConnName & " successfully.")
                 ElseIf strResult = "ERROR!" Then
                     'remove from treeview
-                    tv.Nodes.Remove(tnRootNode)
+                    rNode.Nodes.Remove(tnRootNode)
                     WriteLog("Cannot add the defined connection: " & strConnName & ".")
                     MessageBox.Show("Cannot add the defined connection.", "Add connection error", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Else
                     ' Unlike the ERROR! branch, this one writes nothing to the log.
-                    tv.Nodes.Remove(tnRootNode)
+                    rNode.Nodes.Remove(tnRootNode)
                     MessageBox.Show("Add connection error occurs." & vbCrLf & strResult, "Add connection error", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
                 ' The timer is restarted on every outcome, so state polling resumes after a failed

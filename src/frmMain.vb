@@ -40,6 +40,116 @@ Partial Public Class frmMain
     ''' </summary>
     Private mPort As UInt16
 #Region "    Form"
+    ''' <summary>
+    ''' Name of the pipe that the background service listens on.
+    ''' </summary>
+    Private Const SERVICE_PIPE As String = "VSPService"
+    ''' <summary>
+    ''' Registry key that holds the serial number and one subkey a connection.
+    ''' </summary>
+    Private Const REG_MAIN_KEY As String = "SOFTWARE\PriteVo"
 
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim i As Integer
+        rNode = tv.Nodes.Add(My.Computer.Name)
+        comsInSys = SerialPort.GetPortNames()
+        ' A real port is one of the system's ports, a virtual port takes a free COM name.
+        For Each cbo As ComboBox In New ComboBox() {cboCom, cboCom2}
+            cbo.Items.AddRange(comsInSys)
+            For i = 1 To 32
+                If Not isComIn("COM" & i, comsInSys) Then cbo.Items.Add("COM" & i)
+            Next
+        Next
+        ' Signal line set 0 starts OFF, sets 1 and 2 start ON and Allow, as in clsCom.
+        For Each cbo As ComboBox In New ComboBox() {cboCom, cboParity, cboStopBit, cboFlow, cboRead, cboWrite, _
+         cboUdpCon, cboProxyType, cboDsr0, cboCts0, cboCd0, cboCom2, cboParity2, cboStopBit2, cboFlow2, _
+         cboRead2, cboWrite2, cboUdpCon2, cboProxyType2, cboDsr02, cboCts02, cboCd02}
+            cbo.SelectedIndex = 0
+        Next
+        For Each cbo As ComboBox In New ComboBox() {cboDsr1, cboCts1, cboCd1, cboDsr2, cboCts2, cboCd2, _
+         cboDsr12, cboCts12, cboCd12, cboDsr22, cboCts22, cboCd22}
+            cbo.SelectedIndex = 1
+        Next
+        cboBaud.SelectedItem = "9600"
+        cboBaud2.SelectedItem = "9600"
+        cboDataBit.SelectedItem = "8"
+        cboDataBit2.SelectedItem = "8"
+        rbServer.Checked = True
+        rbRaw.Checked = True
+        ' Licence check: the main window stays disabled behind the dialog until a valid serial is
+        ' saved.
+        If Not serialNumber.verify(CStr(Registry.GetValue("HKEY_LOCAL_MACHINE\" & REG_MAIN_KEY, "SerialNumber", ""))) Then
+            frmSerialNumber.Show(Me)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The connection name is the port name and the type, as "COM3 [Server]".
+    ''' </summary>
+    Private Sub ConnName_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboCom.SelectedIndexChanged, _
+     rbServer.CheckedChanged, rbClient.CheckedChanged, rbUdp.CheckedChanged
+        txtCreate.Text = cboCom.Text & " [" & IIf(rbServer.Checked, "Server", IIf(rbClient.Checked, "Client", "UDP")) & "]"
+    End Sub
+
+    Private Function xorCipher(ByVal text As String, ByVal key As Integer) As String
+        Dim result As New System.Text.StringBuilder
+        For Each c As Char In text
+            result.Append(ChrW(AscW(c) Xor key))
+        Next
+        Return result.ToString
+    End Function
+
+    Private Function isComIn(ByVal name As String, ByVal list() As String) As Boolean
+        Return list IsNot Nothing AndAlso Array.IndexOf(list, name) >= 0
+    End Function
+
+    ''' <summary>
+    ''' Whether a connection in the tree already uses the port; its port node keeps the name in Tag.
+    ''' </summary>
+    Private Function isComExist(ByVal name As String) As Boolean
+        For Each conn As TreeNode In rNode.Nodes
+            If conn.Nodes.Count > 0 AndAlso CStr(conn.Nodes(0).Tag) = name Then Return True
+        Next
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Sends one command line to the service and returns its reply line, "OK!" or "ERROR!".
+    ''' </summary>
+    Private Function SendCommand(ByVal cmd As String) As String
+        Try
+            Using pipe As New NamedPipeClientStream(".", SERVICE_PIPE, PipeDirection.InOut)
+                pipe.Connect(2000)
+                Dim writer As New StreamWriter(pipe)
+                writer.WriteLine(cmd)
+                writer.Flush()
+                Return New StreamReader(pipe).ReadLine()
+            End Using
+        Catch ex As Exception
+            Return "The VSP service cannot be reached: " & ex.Message
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Saves one connection as a subkey named by the connection, one value a field of vCom.
+    ''' </summary>
+    Private Sub SetReg(ByVal name As String, ByVal connType As String, ByVal netSettings As String, ByVal portSettings As String, _
+     ByVal protocolSettings As String, ByVal proxySettings As String, ByVal securitySettings As String, ByVal signLines As String)
+        Using regKey As RegistryKey = Registry.LocalMachine.CreateSubKey(REG_MAIN_KEY & "\" & name)
+            regKey.SetValue("connType", connType)
+            regKey.SetValue("netSettings", netSettings)
+            regKey.SetValue("portSettings", portSettings)
+            regKey.SetValue("protocolSettings", protocolSettings)
+            regKey.SetValue("proxySettings", proxySettings)
+            regKey.SetValue("securitySettings", securitySettings)
+            regKey.SetValue("signLines", signLines)
+        End Using
+    End Sub
+
+    Private Sub RemoveRegMainKey(ByVal name As String)
+        Using regKey As RegistryKey = Registry.LocalMachine.OpenSubKey(REG_MAIN_KEY, True)
+            If regKey IsNot Nothing Then regKey.DeleteSubKey(name, False)
+        End Using
+    End Sub
 #End Region
 End Class

@@ -525,4 +525,160 @@ Partial Public Class frmMain
         End Select
     End Sub
 #End Region
+#Region "Toolbar and Menu Click"
+    ''' <summary>
+    ''' The connection node of the selection, resolved as btnUpdate resolves it; Nothing for the
+    ''' root or no selection.
+    ''' </summary>
+    Private Function SelectedConnection() As TreeNode
+        If tv.SelectedNode Is Nothing Then Return Nothing
+        Select Case tv.SelectedNode.Level
+            Case 1
+                Return tv.SelectedNode
+            Case 2
+                Return tv.SelectedNode.Parent
+            Case 3
+                Return tv.SelectedNode.Parent.Parent
+        End Select
+        Return Nothing
+    End Function
+
+    'Edit event
+    Private Sub tbtnEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbtnEdit.Click, cmEdit.Click
+        Dim tnConn As TreeNode = SelectedConnection()
+        If tnConn Is Nothing Then Exit Sub
+        Dim cPort As vCom = GetRegCom(tnConn.Text)
+        Dim thisCom As clsCom
+        Select Case tnConn.Tag
+            Case "Server"
+                thisCom = GetServerCOM(cPort)
+            Case "Client"
+                thisCom = GetClientCOM(cPort)
+            Case Else
+                thisCom = GetUdpCOM(cPort)
+        End Select
+        tabMain.SelectedTab = tpEditMain
+        rbServer2.Checked = (tnConn.Tag = "Server")
+        rbClient2.Checked = (tnConn.Tag = "Client")
+        rbUdp2.Checked = (tnConn.Tag = "UDP")
+        'Port
+        If Not cboCom2.Items.Contains(thisCom.Name) Then cboCom2.Items.Add(thisCom.Name)
+        cboCom2.SelectedItem = thisCom.Name
+        chkVsp2.Checked = thisCom.isVirtual
+        chkBaudEmulation2.Checked = thisCom.isBaudEmulation
+        If Not thisCom.isVirtual Then
+            cboBaud2.SelectedItem = thisCom.BaudRate
+            cboParity2.SelectedItem = thisCom.Parity
+            cboDataBit2.SelectedItem = thisCom.DateBits
+            cboStopBit2.SelectedItem = thisCom.StopBits
+            cboFlow2.SelectedItem = thisCom.FlowControl
+        End If
+        rbRaw2.Checked = (thisCom.Protocol <> "TELNET")
+        rbTelnet2.Checked = (thisCom.Protocol = "TELNET")
+        'Signal lines
+        cboDsr02.SelectedIndex = thisCom.DSR0
+        cboCts02.SelectedIndex = thisCom.CTS0
+        cboCd02.SelectedIndex = thisCom.CD0
+        cboDsr12.SelectedIndex = thisCom.DSR1
+        cboCts12.SelectedIndex = thisCom.CTS1
+        cboCd12.SelectedIndex = thisCom.CD1
+        cboDsr22.SelectedIndex = thisCom.DSR2
+        cboCts22.SelectedIndex = thisCom.CTS2
+        cboCd22.SelectedIndex = thisCom.CD2
+        'Security
+        chkEnEnc2.Checked = (thisCom.CryptDLL.Length > 0)
+        chkReqPwd2.Checked = (thisCom.AuthDLL.Length > 0)
+        txtReqPwd2.Text = thisCom.AuthPwd
+        If TypeOf thisCom Is clsUdpCom Then
+            Dim udpCom As clsUdpCom = thisCom
+            txtRemoteIp2.Text = udpCom.RemoteHost
+            txtRemotePort2.Text = udpCom.RemotePort
+            chkLocalPort2.Checked = (udpCom.LocalPort <> udpCom.RemotePort)
+            txtLocalPort2.Text = udpCom.LocalPort
+            txtUdpCon2.Text = udpCom.Pause
+            ' The access digit is 2*(read<>0) + (write<>0).
+            cboRead2.SelectedIndex = udpCom.AccessRight \ 2
+            cboWrite2.SelectedIndex = udpCom.AccessRight Mod 2
+            cboUdpCon2.SelectedIndex = udpCom.PauseType
+        Else
+            ' Server and client share these TCP and protocol settings under the same names.
+            Dim tcpCom As Object = thisCom
+            chkNagle2.Checked = tcpCom.isDisableNagle
+            chkKa2.Checked = tcpCom.isKeepAlive
+            numKa2.Value = tcpCom.KaInerval
+            numRep2.Value = tcpCom.KaReInterval
+            chkNoAct2.Checked = (tcpCom.NoActivityInterval > 0)
+            If chkNoAct2.Checked Then numNoAct2.Value = tcpCom.NoActivityInterval
+            chkConn2.Checked = Not tcpCom.isOpen
+            cboRead2.SelectedIndex = thisCom.PortReadRightIndex
+            cboWrite2.SelectedIndex = thisCom.PortWriteRightIndex
+            chkNotify2.Checked = tcpCom.TelnetNotify
+            chkSend2.Checked = (tcpCom.TelnetPingInterval > 0)
+            If chkSend2.Checked Then numSend2.Value = tcpCom.TelnetPingInterval
+        End If
+        If TypeOf thisCom Is clsServerCom Then
+            Dim serverCom As clsServerCom = thisCom
+            txtRemotePort2.Text = serverCom.TcpPort
+            txtMaxConn2.Text = serverCom.MaxConnections
+        ElseIf TypeOf thisCom Is clsClientCom Then
+            Dim clientCom As clsClientCom = thisCom
+            lvIpList2.Items.Clear()
+            For Each strHost As String In clientCom.RemoteList
+                lvIpList2.Items.Add(Split(strHost, ":")(0)).SubItems.Add(Split(strHost, ":")(1))
+            Next
+            txtRecon2.Text = clientCom.ReconnectionInterval
+            chkProxy2.Checked = clientCom.isProxy
+            If clientCom.isProxy Then cboProxyType2.SelectedItem = clientCom.ProxyType
+            txtProxyAddr2.Text = clientCom.ProxyServer
+            txtProxyPort2.Text = clientCom.ProxyPort
+            chkProxyRedirect2.Checked = clientCom.isRedirect
+            chkEnProxyAu2.Checked = clientCom.isEnableProxyAuthorization
+            txtProxyUser2.Text = clientCom.ProxyUser
+            txtProxyPwd2.Text = clientCom.ProxyPassword
+        End If
+        txtUpdate.Text = tnConn.Text
+    End Sub
+
+    'Delete event
+    Private Sub tbtnDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbtnDelete.Click, cmDelete.Click
+        Dim tnConn As TreeNode = SelectedConnection()
+        If tnConn IsNot Nothing Then DeleteConnection(tnConn)
+    End Sub
+
+    'Delete all event
+    Private Sub tbtnDeleteAll_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbtnDeleteAll.Click, cmDelAll.Click
+        Dim tnConns(rNode.Nodes.Count - 1) As TreeNode
+        rNode.Nodes.CopyTo(tnConns, 0)
+        For Each tnConn As TreeNode In tnConns
+            DeleteConnection(tnConn)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Sends the service a DELETE for the connection's key, its port name and type as ADD sent it,
+    ''' as "COM3 [Server]". Only on OK! the node and the registry key go.
+    ''' </summary>
+    Private Sub DeleteConnection(ByVal tnConn As TreeNode)
+        Dim strConnName As String = tnConn.Text
+        Dim strResult As String = SendCommand("DELETE " & tnConn.Nodes(0).Tag & " [" & tnConn.Tag & "]!")
+        If strResult = "OK!" Then
+            rNode.Nodes.Remove(tnConn)
+            RemoveRegMainKey(strConnName)
+            WriteLog("Delete " & strConnName & " successfully.")
+        ElseIf strResult = "ERROR!" Then
+            WriteLog("Cannot delete the defined connection: " & strConnName & ".")
+            MessageBox.Show("Cannot delete the defined connection.", "Delete connection error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            MessageBox.Show("Delete connection error occurs." & vbCrLf & strResult, "Delete connection error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+    End Sub
+
+    Private Sub cmExpand_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmExpand.Click
+        tv.ExpandAll()
+    End Sub
+
+    Private Sub cmCollapse_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmCollapse.Click
+        tv.CollapseAll()
+    End Sub
+#End Region
 End Class

@@ -145,8 +145,166 @@ Partial Public Class frmMain
 
         End If
 
+        GetSecurity(thisCom, securityArgs)
+
         Return thisCom
     End Function
+
+    ''' <summary>
+    ''' Builds a TCP server port object from the raw strings written by btnCreate_Click. Network
+    ''' text is ":port:nagle:ka:kaMs:repMs:noActMs"; raw protocol text is "RAW:conn:maxConn:read:write".
+    ''' </summary>
+    Private Function GetServerCOM(ByVal cPort As vCom) As clsServerCom
+
+        Dim thisCom As New clsServerCom
+        Dim StrTmp() As String
+        thisCom.ConnectionType = "Server"
+        GetComSettings(thisCom, cPort)
+        GetTcpSettings(thisCom, cPort.netSettings, cPort.protocolSettings)
+
+        StrTmp = Split(cPort.netSettings, ":")
+        If StrTmp.Length > 1 Then
+            thisCom.RemoteHost = StrTmp(0)
+            thisCom.TcpPort = StrTmp(1)
+        End If
+
+        StrTmp = Split(cPort.protocolSettings, ":")
+        If StrTmp(0) = "RAW" And StrTmp.Length > 2 Then thisCom.MaxConnections = StrTmp(2)
+
+        Return thisCom
+    End Function
+
+    ''' <summary>
+    ''' Builds a TCP client port object from the raw strings written by btnCreate_Click. Network
+    ''' text holds one "host:port:nagle:ka:kaMs:repMs:noActMs" line a host; raw protocol text is
+    ''' "RAW:conn:reconnectMs:read:write"; proxy text is "type:server:port:redirect:user:1:password",
+    ''' the password through xorCipher.
+    ''' </summary>
+    Private Function GetClientCOM(ByVal cPort As vCom) As clsClientCom
+
+        Dim thisCom As New clsClientCom
+        Dim StrTmp() As String
+        thisCom.ConnectionType = "Client"
+        GetComSettings(thisCom, cPort)
+
+        thisCom.RemoteList = Split(cPort.netSettings, vbNewLine)
+        ' The TCP options are the same on every host line, so the first one gives them.
+        GetTcpSettings(thisCom, thisCom.RemoteList(0), cPort.protocolSettings)
+
+        StrTmp = Split(cPort.protocolSettings, ":")
+        If StrTmp(0) = "RAW" And StrTmp.Length > 2 Then thisCom.ReconnectionInterval = StrTmp(2)
+
+        StrTmp = Split(cPort.proxySettings, ":")
+        If StrTmp.Length > 6 Then
+            thisCom.isProxy = (StrTmp(0) <> "NONE")
+            If thisCom.isProxy Then thisCom.ProxyType = StrTmp(0)
+            thisCom.ProxyServer = StrTmp(1)
+            thisCom.ProxyPort = StrTmp(2)
+            thisCom.isRedirect = (StrTmp(3) = "1")
+            thisCom.ProxyUser = StrTmp(4)
+            thisCom.isEnableProxyAuthorization = (StrTmp(4).Length > 0)
+            thisCom.ProxyPassword = xorCipher(StrTmp(6), 255)
+        End If
+
+        Return thisCom
+    End Function
+
+    ''' <summary>
+    ''' Reads the TCP options of a network line ("...:nagle:ka:kaMs:repMs:noActMs" from the third
+    ''' field) and the protocol text, "RAW:conn:x:read:write" or "TELNET:conn:1:notify:pingMs:dsr:cts:cd",
+    ''' into a clsServerCom or clsClientCom, which keep them under the same names. Seconds come back
+    ''' from milliseconds.
+    ''' </summary>
+    Private Sub GetTcpSettings(ByVal thisCom As Object, ByVal netLine As String, ByVal protocolArgs As String)
+
+        Dim StrTmp() As String = Split(netLine, ":")
+        If StrTmp.Length > 6 Then
+            thisCom.isDisableNagle = (StrTmp(2) = "0")
+            thisCom.isKeepAlive = (StrTmp(3) = "1")
+            thisCom.KaInerval = StrTmp(4) / 1000
+            thisCom.KaReInterval = StrTmp(5) / 1000
+            thisCom.NoActivityInterval = StrTmp(6) / 1000
+        End If
+
+        StrTmp = Split(protocolArgs, ":")
+        thisCom.Protocol = StrTmp(0)
+        ' "1" in the second field keeps the connection closed until the local port is open.
+        If StrTmp.Length > 1 Then thisCom.isOpen = (StrTmp(1) <> "1")
+        If StrTmp(0) = "RAW" And StrTmp.Length > 4 Then
+            thisCom.PortReadRightIndex = StrTmp(3)
+            thisCom.PortWriteRightIndex = StrTmp(4)
+        ElseIf StrTmp.Length > 7 Then
+            thisCom.TelnetNotify = (StrTmp(3) = "1")
+            thisCom.TelnetPingInterval = StrTmp(4) / 1000
+            thisCom.DSR2 = StrTmp(5)
+            thisCom.CTS2 = StrTmp(6)
+            thisCom.CD2 = StrTmp(7)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads what every port kind shares: the port text ("Real:port:baud,parity,data,stop[,X|,P]:emulation"
+    ''' or "Virtual:port:emulation"), the six signal line values and the security text.
+    ''' </summary>
+    Private Sub GetComSettings(ByVal thisCom As clsCom, ByVal cPort As vCom)
+
+        Dim StrTmp() As String = Split(cPort.portSettings, ":")
+        If StrTmp.Length > 2 Then
+            thisCom.isVirtual = (StrTmp(0).ToLower = "virtual")
+            thisCom.Name = StrTmp(1)
+            thisCom.isBaudEmulation = (StrTmp(StrTmp.Length - 1) <> "0")
+            If Not thisCom.isVirtual Then
+                Dim TmpFirst() As String = Split(StrTmp(2), ",")
+                If TmpFirst.Length > 3 Then
+                    thisCom.BaudRate = TmpFirst(0)
+                    Select Case TmpFirst(1)
+                        Case "N"
+                            thisCom.Parity = "No parity"
+                        Case "O"
+                            thisCom.Parity = "Odd"
+                        Case "E"
+                            thisCom.Parity = "Even"
+                        Case "M"
+                            thisCom.Parity = "Mark"
+                        Case "S"
+                            thisCom.Parity = "Space"
+                    End Select
+                    thisCom.DateBits = TmpFirst(2)
+                    thisCom.StopBits = TmpFirst(3)
+                    thisCom.FlowControl = "None"
+                    If TmpFirst.Length > 4 Then
+                        If TmpFirst(4) = "X" Then thisCom.FlowControl = "Xon/Xoff"
+                        If TmpFirst(4) = "P" Then thisCom.FlowControl = "Hardware"
+                    End If
+                End If
+            End If
+        End If
+
+        StrTmp = Split(cPort.signLines, ":")
+        If StrTmp.Length > 5 Then
+            thisCom.DSR0 = StrTmp(0)
+            thisCom.CTS0 = StrTmp(1)
+            thisCom.CD0 = StrTmp(2)
+            thisCom.DSR1 = StrTmp(3)
+            thisCom.CTS1 = StrTmp(4)
+            thisCom.CD1 = StrTmp(5)
+        End If
+
+        GetSecurity(thisCom, cPort.securitySettings)
+    End Sub
+
+    ''' <summary>
+    ''' Security text is "crypt.dll:auth.dll^password", the password through xorCipher, or "NONE".
+    ''' </summary>
+    Private Sub GetSecurity(ByVal thisCom As clsCom, ByVal securityArgs As String)
+        Dim StrTmp() As String = Split(securityArgs, ":")
+        If StrTmp.Length > 1 Then
+            thisCom.CryptDLL = StrTmp(0)
+            Dim auth() As String = Split(StrTmp(1), "^")
+            thisCom.AuthDLL = auth(0)
+            If auth.Length > 1 Then thisCom.AuthPwd = xorCipher(auth(1), 255)
+        End If
+    End Sub
 
     ''' <summary>
     ''' Adds one port under rootNode. ModifyTvNode later addresses these children by index, so any

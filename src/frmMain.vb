@@ -76,6 +76,15 @@ Partial Public Class frmMain
         cboDataBit2.SelectedItem = "8"
         rbServer.Checked = True
         rbRaw.Checked = True
+        ' Every saved connection; the next TCP port follows the highest one they use.
+        Using regKey As RegistryKey = Registry.LocalMachine.OpenSubKey(REG_MAIN_KEY)
+            If regKey IsNot Nothing Then
+                For Each strName As String In regKey.GetSubKeyNames()
+                    AddTvNode(rNode, GetRegCom(strName))
+                Next
+            End If
+        End Using
+        If mPort > 0 Then txtRemotePort.Text = (mPort + 1).ToString
         ' Licence check: the main window stays disabled behind the dialog until a valid serial is
         ' saved.
         If Not serialNumber.verify(CStr(Registry.GetValue("HKEY_LOCAL_MACHINE\" & REG_MAIN_KEY, "SerialNumber", ""))) Then
@@ -84,11 +93,16 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' The connection name is the port name and the type, as "COM3 [Server]".
+    ''' The connection name is the port name and the type, as "COM3 [Server]". A port changed on
+    ''' the Edit tab renames the connection, as btnUpdate expects.
     ''' </summary>
     Private Sub ConnName_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboCom.SelectedIndexChanged, _
-     rbServer.CheckedChanged, rbClient.CheckedChanged, rbUdp.CheckedChanged
-        txtCreate.Text = cboCom.Text & " [" & IIf(rbServer.Checked, "Server", IIf(rbClient.Checked, "Client", "UDP")) & "]"
+     rbServer.CheckedChanged, rbClient.CheckedChanged, rbUdp.CheckedChanged, cboCom2.SelectedIndexChanged
+        If sender Is cboCom2 Then
+            txtUpdate.Text = cboCom2.Text & " [" & IIf(rbServer2.Checked, "Server", IIf(rbClient2.Checked, "Client", "UDP")) & "]"
+        Else
+            txtCreate.Text = cboCom.Text & " [" & IIf(rbServer.Checked, "Server", IIf(rbClient.Checked, "Client", "UDP")) & "]"
+        End If
     End Sub
 
     Private Function xorCipher(ByVal text As String, ByVal key As Integer) As String
@@ -145,6 +159,24 @@ Partial Public Class frmMain
             regKey.SetValue("signLines", signLines)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Reads one connection saved by SetReg.
+    ''' </summary>
+    Private Function GetRegCom(ByVal name As String) As vCom
+        Dim com As New vCom
+        com.regMainKey = name
+        Using regKey As RegistryKey = Registry.LocalMachine.OpenSubKey(REG_MAIN_KEY & "\" & name)
+            com.connType = regKey.GetValue("connType", "")
+            com.netSettings = regKey.GetValue("netSettings", "")
+            com.portSettings = regKey.GetValue("portSettings", "")
+            com.protocolSettings = regKey.GetValue("protocolSettings", "")
+            com.proxySettings = regKey.GetValue("proxySettings", "")
+            com.securitySettings = regKey.GetValue("securitySettings", "")
+            com.signLines = regKey.GetValue("signLines", "")
+        End Using
+        Return com
+    End Function
 
     Private Sub RemoveRegMainKey(ByVal name As String)
         Using regKey As RegistryKey = Registry.LocalMachine.OpenSubKey(REG_MAIN_KEY, True)

@@ -330,7 +330,7 @@ Partial Public Class frmMain
                         'Not use VSP, it's real connection.
                         strPortSettings = "Real:" & cboCom2.Text & ":" & cboBaud2.Text & "," & _
                         cboParity2.Text.Substring(0, 1) & "," & _
-                        cboDataBit2.Text & "," & cboStopBit2.Text & "," & cboFlow2.Text.Substring(0, 1)
+                        cboDataBit2.Text & "," & cboStopBit2.Text & Choose(cboFlow2.SelectedIndex + 1, "", ",X", ",P")
                         strPortSettings += ":" & IIf(chkBaudEmulation2.Checked = True, "1", "0")
                     Else
                         'Use VSP.
@@ -366,7 +366,7 @@ Partial Public Class frmMain
                             & cboCts22.SelectedIndex.ToString & ":" _
                             & cboCd22.SelectedIndex.ToString
                         End If
-                        strProxySettings = "NONE::0:0::1"
+                        strProxySettings = "NONE::0:0::1:"
                     ElseIf rbClient2.Checked = True Then 'Client
                         strConnType = "CLIENT"
                         strComNumber = "Client"
@@ -502,7 +502,8 @@ Partial Public Class frmMain
                         Dim udt As New vCom
                         ' The saved key comes from the name box, not from the tree node.
                         udt.regMainKey = txtUpdate.Text.Trim
-                        udt.connType = strConnType
+                        ' The node keeps its type word as Create wrote it, "Server", "Client" or "UDP".
+                        udt.connType = tnSelectedNode.Tag
                         udt.netSettings = strNetSettings
                         udt.portSettings = strPortSettings
                         udt.protocolSettings = strProtocolSettings

@@ -10,6 +10,7 @@ Public Class AppFixture
     Private ReadOnly service As Process
     Private Shared ReadOnly serviceLines As New ConcurrentQueue(Of String)
     Private Shared ReadOnly work As New BlockingCollection(Of Action)
+    Private Shared ReadOnly messageBoxes As New List(Of String)
 
     Public Sub New()
         Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", registryPath)
@@ -20,10 +21,22 @@ Public Class AppFixture
         AddHandler service.OutputDataReceived, Sub(s, e) If e.Data IsNot Nothing Then serviceLines.Enqueue(e.Data)
         service.BeginOutputReadLine()
         Dim ui As New Threading.Thread(Sub()
-                                 For Each item As Action In work.GetConsumingEnumerable()
-                                     item()
-                                 Next
-                             End Sub)
+                                           ' Closes each message box that opens and keeps its title.
+                                           Dim closer As New Timer With {.Interval = 100}
+                                           AddHandler closer.Tick, Sub()
+                                                                       For Each form As Form In Application.OpenForms
+                                                                           If Not TypeOf form Is frmMain AndAlso Not TypeOf form Is frmSerialNumber Then
+                                                                               messageBoxes.Add(form.Text)
+                                                                               form.Close()
+                                                                               Exit For
+                                                                           End If
+                                                                       Next
+                                                                   End Sub
+                                           closer.Start()
+                                           For Each item As Action In work.GetConsumingEnumerable()
+                                               item()
+                                           Next
+                                       End Sub)
         ui.IsBackground = True
         ui.SetApartmentState(Threading.ApartmentState.STA)
         ui.Start()
@@ -36,14 +49,17 @@ Public Class AppFixture
     End Sub
 
     ''' <summary>
-    ''' Runs a test body on the UI thread and rethrows what it throws.
+    ''' Runs a test body on the UI thread and rethrows what it throws; a message box that the test
+    ''' did not expect fails it.
     ''' </summary>
     Public Shared Sub OnUi(ByVal body As Action)
         Dim failure As Exception = Nothing
         Using done As New Threading.ManualResetEventSlim
             work.Add(Sub()
                          Try
+                             messageBoxes.Clear()
                              body()
+                             If messageBoxes.Count > 0 Then Throw New Xunit.Sdk.XunitException("Unexpected message box: " & messageBoxes(0))
                          Catch ex As Exception
                              failure = ex
                          Finally
@@ -97,25 +113,14 @@ Public Class AppFixture
     End Function
 
     ''' <summary>
-    ''' Closes the next message box that the action opens and returns its title.
+    ''' Runs the action and returns the title of the first message box that it opened.
     ''' </summary>
     Public Shared Function CloseMessageBox(ByVal action As Action) As String
-        Dim text As String = Nothing
-        Dim closer As New Timer With {.Interval = 100}
-        AddHandler closer.Tick, Sub()
-                                    For Each form As Form In Application.OpenForms
-                                        If Not TypeOf form Is frmMain AndAlso Not TypeOf form Is frmSerialNumber Then
-                                            text = form.Text
-                                            closer.Stop()
-                                            form.Close()
-                                            Exit For
-                                        End If
-                                    Next
-                                End Sub
-        closer.Start()
+        messageBoxes.Clear()
         action()
-        closer.Dispose()
-        Return text
+        Dim title As String = messageBoxes.FirstOrDefault()
+        messageBoxes.Clear()
+        Return title
     End Function
 
     Public Shared Function SavedValue(ByVal connection As String, ByVal name As String) As Object
@@ -125,8 +130,11 @@ Public Class AppFixture
         End Using
     End Function
 
+    ''' <summary>
+    ''' The connection node of that name; Mono's registry gives saved names back in lower case.
+    ''' </summary>
     Public Shared Function ConnectionNode(ByVal main As frmMain, ByVal name As String) As TreeNode
-        Return main.tv.Nodes(0).Nodes.Cast(Of TreeNode).FirstOrDefault(Function(n) n.Text = name)
+        Return main.tv.Nodes(0).Nodes.Cast(Of TreeNode).FirstOrDefault(Function(n) String.Equals(n.Text, name, StringComparison.OrdinalIgnoreCase))
     End Function
 End Class
 

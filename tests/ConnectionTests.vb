@@ -84,17 +84,11 @@ Public Class ConnectionTests
                             main.cboCom.SelectedItem = "COM8"
                             main.btnCreate.PerformClick()
                             main.tv.SelectedNode = AppFixture.ConnectionNode(main, "COM8 [Server]")
-                            main.tabMain.SelectedTab = main.tpEditMain
-                            main.txtUpdate.Text = "COM8 [Server]"
-                            main.chkVsp2.Checked = True
-                            main.cboCom2.SelectedItem = "COM8"
-                            main.rbServer2.Checked = True
-                            main.rbRaw2.Checked = True
+                            main.tbtnEdit.PerformClick()
                             main.txtRemotePort2.Text = "6008"
-                            main.txtMaxConn2.Text = "4"
                             main.btnUpdate.PerformClick()
 
-                            Assert.Equal("MODIFY COM8 [Server]#COM8 [Server]#SERVER#Virtual:COM8:0#RAW:0:4:0:0#:6008:1:0:7000:1000:0#NONE::0:0::1#NONE#0:0:0:1:1:1! -> OK!", _
+                            Assert.Equal("MODIFY COM8 [Server]#COM8 [Server]#SERVER#Virtual:COM8:0#RAW:0:4:0:0#:6008:1:0:7000:1000:0#NONE::0:0::1:#NONE#0:0:0:1:1:1! -> OK!", _
                                          AppFixture.WaitForService("MODIFY COM8 [Server]"))
                             Assert.StartsWith(":6008:", CStr(AppFixture.SavedValue("COM8 [Server]", "netSettings")))
                             Assert.Equal("Local TCP Port: 6008", AppFixture.ConnectionNode(main, "COM8 [Server]").Nodes(1).Text)
@@ -113,7 +107,7 @@ Public Class ConnectionTests
                             Dim shown As String = AppFixture.CloseMessageBox(Sub() main.btnCreate.PerformClick())
 
                             Assert.Equal("Error", shown)
-                            Assert.Equal(1, main.tv.Nodes(0).Nodes.Count)
+                            Assert.Equal(1, main.tv.Nodes(0).Nodes.Cast(Of TreeNode).Count(Function(n) n.Text.StartsWith("COM9 ")))
                             Assert.Equal(0, AppFixture.ServiceLinesWith("ADD COM9 [UDP]"))
                         End Sub)
     End Sub

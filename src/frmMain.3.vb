@@ -617,7 +617,7 @@ Partial Public Class frmMain
         rtbLog.AppendText(Now.ToString + " : " + msg + vbNewLine)
     End Sub
 
-    Private Sub chkLocalPort_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkLocalPort_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkLocalPort.CheckedChanged
         If chkLocalPort.Checked Then
             txtLocalPort.Enabled = True
         Else
@@ -625,7 +625,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub chkLocalPort2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkLocalPort2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkLocalPort2.CheckedChanged
         If chkLocalPort2.Checked Then
             txtLocalPort2.Enabled = True
         Else
@@ -637,19 +637,19 @@ Partial Public Class frmMain
     ''' Disabling the checkbox also disables its text box. Enabling it again leaves the box disabled
     ''' until the check state changes.
     ''' </summary>
-    Private Sub chkLocalPort_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkLocalPort_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkLocalPort.EnabledChanged
         If Not chkLocalPort.Enabled Then
             txtLocalPort.Enabled = False
         End If
     End Sub
 
-    Private Sub chkLocalPort2_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkLocalPort2_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkLocalPort2.EnabledChanged
         If Not chkLocalPort2.Enabled Then
             txtLocalPort2.Enabled = False
         End If
     End Sub
 
-    Private Sub chkNoAct_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkNoAct_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkNoAct.CheckedChanged
         If chkNoAct.Checked Then
             numNoAct.Enabled = True
         Else
@@ -657,7 +657,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub chkNoAct2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkNoAct2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkNoAct2.CheckedChanged
         If chkNoAct2.Checked Then
             numNoAct2.Enabled = True
         Else
@@ -669,15 +669,137 @@ Partial Public Class frmMain
     ''' Same rule for numNoAct: it stays disabled after the checkbox is enabled again, until the
     ''' check state changes.
     ''' </summary>
-    Private Sub chkNoAct_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkNoAct_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkNoAct.EnabledChanged
         If Not chkNoAct.Enabled Then
             numNoAct.Enabled = False
         End If
     End Sub
 
-    Private Sub chkNoAct2_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkNoAct2_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkNoAct2.EnabledChanged
         If Not chkNoAct2.Enabled Then
             numNoAct2.Enabled = False
         End If
     End Sub
+#Region "Create and Edit tab controls"
+    ''' <summary>
+    ''' The control of that name on the sender's tab: on the Edit tab the same control's name ends
+    ''' in "2". Names are matched without regard to case, as txtRemoteIP and txtRemoteIp2 need.
+    ''' </summary>
+    Private Function TabCtl(ByVal sender As Control, ByVal name As String) As Object
+        Return Controls.Find(name & IIf(sender.Name.EndsWith("2"), "2", ""), True)(0)
+    End Function
+
+    ''' <summary>
+    ''' Telnet is unavailable for UDP and for a client while its host list holds two or more
+    ''' hosts; raw data is sent then.
+    ''' </summary>
+    Private Sub CheckTelnet(ByVal sender As Control)
+        TabCtl(sender, "rbTelnet").Enabled = Not TabCtl(sender, "rbUdp").Checked AndAlso _
+         Not (TabCtl(sender, "rbClient").Checked AndAlso TabCtl(sender, "lvIpList").Items.Count > 1)
+        If Not TabCtl(sender, "rbTelnet").Enabled Then TabCtl(sender, "rbRaw").Checked = True
+    End Sub
+
+    'Host list: add the host and port boxes
+    Private Sub btnAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdd.Click, btnAdd2.Click
+        TabCtl(sender, "lvIpList").Items.Add(TabCtl(sender, "txtRemoteIp").Text.Trim).SubItems.Add(TabCtl(sender, "txtRemotePort").Text.Trim)
+        CheckTelnet(sender)
+    End Sub
+
+    'Host list: remove the selected hosts
+    Private Sub btnDelOne_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDelOne.Click, btnDelOne2.Click
+        Dim lv As ListView = TabCtl(sender, "lvIpList")
+        Do While lv.SelectedItems.Count > 0
+            lv.SelectedItems(0).Remove()
+        Loop
+        CheckTelnet(sender)
+    End Sub
+
+    'Host list: remove every host
+    Private Sub btnDelAll_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDelAll.Click, btnDelAll2.Click
+        TabCtl(sender, "lvIpList").Items.Clear()
+        CheckTelnet(sender)
+    End Sub
+
+    ''' <summary>
+    ''' A host list file (.lst) holds one "host:port" line a host.
+    ''' </summary>
+    Private Sub btnSaveList_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSaveList.Click, btnSaveList2.Click
+        If sFd.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim lines As New List(Of String)
+        For Each item As ListViewItem In TabCtl(sender, "lvIpList").Items
+            lines.Add(item.SubItems(0).Text & ":" & item.SubItems(1).Text)
+        Next
+        File.WriteAllLines(sFd.FileName, lines.ToArray())
+    End Sub
+
+    Private Sub btnLoadList_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLoadList.Click, btnLoadList2.Click
+        If oFd.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim lv As ListView = TabCtl(sender, "lvIpList")
+        lv.Items.Clear()
+        For Each strLine As String In File.ReadAllLines(oFd.FileName)
+            If strLine.IndexOf(":") > 0 Then lv.Items.Add(Split(strLine, ":")(0).Trim).SubItems.Add(Split(strLine, ":")(1).Trim)
+        Next
+        CheckTelnet(sender)
+    End Sub
+
+    ''' <summary>
+    ''' Shows what the connection type uses and hides the rest: the server, client and UDP panels
+    ''' share one place, the client's host list and the server and UDP notes another. The remote
+    ''' host box serves client and UDP, a different local port UDP, the proxy settings the client.
+    ''' </summary>
+    Private Sub ConnType_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbServer.CheckedChanged, _
+     rbClient.CheckedChanged, rbUdp.CheckedChanged, rbServer2.CheckedChanged, rbClient2.CheckedChanged, rbUdp2.CheckedChanged
+        Dim isServer As Boolean = TabCtl(sender, "rbServer").Checked
+        Dim isClient As Boolean = TabCtl(sender, "rbClient").Checked
+        Dim isUdp As Boolean = TabCtl(sender, "rbUdp").Checked
+        TabCtl(sender, "pnServer").Visible = isServer
+        TabCtl(sender, "lblServerInfo").Visible = isServer
+        TabCtl(sender, "pnClient").Visible = isClient
+        TabCtl(sender, "gbClient").Visible = isClient
+        TabCtl(sender, "pnUdp").Visible = isUdp
+        TabCtl(sender, "lblUdpInfo").Visible = isUdp
+        TabCtl(sender, "lblRemoteIp").Enabled = Not isServer
+        TabCtl(sender, "txtRemoteIp").Enabled = Not isServer
+        TabCtl(sender, "btnAdd").Enabled = isClient
+        TabCtl(sender, "chkLocalPort").Enabled = isUdp
+        TabCtl(sender, "chkProxy").Parent.Enabled = isClient
+        CheckTelnet(sender)
+    End Sub
+
+    Private Sub rbRaw_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbRaw.CheckedChanged, rbRaw2.CheckedChanged
+        TabCtl(sender, "pnRaw").Visible = sender.Checked
+        TabCtl(sender, "pnTelnet").Visible = Not sender.Checked
+    End Sub
+
+    ''' <summary>
+    ''' Each option enables what it governs: the serial line settings are for a real port only.
+    ''' The proxy user and password follow their checkbox while the proxy is on.
+    ''' </summary>
+    Private Sub Options_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkVsp.CheckedChanged, _
+     chkVsp2.CheckedChanged, chkKa.CheckedChanged, chkKa2.CheckedChanged, chkSend.CheckedChanged, chkSend2.CheckedChanged, _
+     chkProxy.CheckedChanged, chkProxy2.CheckedChanged, chkEnProxyAu.CheckedChanged, chkEnProxyAu2.CheckedChanged
+        Dim isOn As Boolean = sender.Checked
+        Dim names() As String
+        Select Case sender.Name.TrimEnd("2"c)
+            Case "chkVsp"
+                isOn = Not sender.Checked
+                names = New String() {"lblBaud", "cboBaud", "lblDataBit", "cboDataBit", "lblParity", "cboParity", _
+                 "lblStopBit", "cboStopBit", "lblFlow", "cboFlow"}
+            Case "chkKa"
+                names = New String() {"lblKaIf", "numKa", "lblKaIfSec", "numRep", "lblKaSec"}
+            Case "chkSend"
+                names = New String() {"numSend"}
+            Case "chkProxy"
+                names = New String() {"lblProxyType", "cboProxyType", "lblProxyAddr", "txtProxyAddr", "lblProxyPort", _
+                 "txtProxyPort", "chkEnProxyAu", "chkProxyRedirect"}
+            Case Else
+                isOn = sender.Checked AndAlso TabCtl(sender, "chkProxy").Checked
+                names = New String() {"lblProxyUser", "txtProxyUser", "lblProxyPwd", "txtProxyPwd"}
+        End Select
+        For Each strName As String In names
+            TabCtl(sender, strName).Enabled = isOn
+        Next
+        If sender.Name.StartsWith("chkProxy") Then Options_CheckedChanged(TabCtl(sender, "chkEnProxyAu"), e)
+    End Sub
+#End Region
 End Class

@@ -637,6 +637,7 @@ Partial Public Class frmMain
             txtProxyUser2.Text = clientCom.ProxyUser
             txtProxyPwd2.Text = clientCom.ProxyPassword
         End If
+        CheckTelnet(rbTelnet2)
         txtUpdate.Text = tnConn.Text
     End Sub
 
@@ -672,6 +673,19 @@ Partial Public Class frmMain
         Else
             MessageBox.Show("Delete connection error occurs." & vbCrLf & strResult, "Delete connection error", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
+    End Sub
+
+    'Help event: no help file ships with the program.
+    Private Sub tbtnHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbtnHelp.Click
+        MessageBox.Show("Create: choose the connection type, the serial port and the settings on the Create Connection tab, then click ""Create connection""." & vbCrLf & vbCrLf & _
+         "Edit: select a connection in the tree and click ""Edit"", change its settings on the Edit Connection tab, then click ""Update""." & vbCrLf & vbCrLf & _
+         "Delete: select a connection and click ""Delete"", or click ""Delete all"" to remove every connection." & vbCrLf & vbCrLf & _
+         "The tree's context menu does the same and expands or collapses the tree.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    'Exit event
+    Private Sub tbtnExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbtnExit.Click
+        Me.Close()
     End Sub
 
     Private Sub cmExpand_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmExpand.Click

@@ -76,6 +76,12 @@ Partial Public Class frmMain
         cboDataBit2.SelectedItem = "8"
         rbServer.Checked = True
         rbRaw.Checked = True
+        ' The options' rules hold from the start.
+        For Each chk As CheckBox In New CheckBox() {chkVsp, chkKa, chkSend, chkProxy, chkEnProxyAu, _
+         chkVsp2, chkKa2, chkSend2, chkProxy2, chkEnProxyAu2}
+            Options_CheckedChanged(chk, EventArgs.Empty)
+        Next
+        chkLocalPort2_CheckedChanged(chkLocalPort2, EventArgs.Empty)
         ' Every saved connection; the next TCP port follows the highest one they use.
         Using regKey As RegistryKey = Registry.LocalMachine.OpenSubKey(REG_MAIN_KEY)
             If regKey IsNot Nothing Then

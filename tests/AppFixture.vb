@@ -11,6 +11,7 @@ Public Class AppFixture
     Private Shared ReadOnly serviceLines As New ConcurrentQueue(Of String)
     Private Shared ReadOnly work As New BlockingCollection(Of Action)
     Private Shared ReadOnly messageBoxes As New List(Of String)
+    Private Shared fileToChoose As String
 
     Public Sub New()
         Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", registryPath)
@@ -21,15 +22,22 @@ Public Class AppFixture
         AddHandler service.OutputDataReceived, Sub(s, e) If e.Data IsNot Nothing Then serviceLines.Enqueue(e.Data)
         service.BeginOutputReadLine()
         Dim ui As New Threading.Thread(Sub()
-                                           ' Closes each message box that opens and keeps its title.
+                                           ' Closes each message box that opens and keeps its title; answers a file dialog with fileToChoose.
                                            Dim closer As New Timer With {.Interval = 100}
                                            AddHandler closer.Tick, Sub()
                                                                        For Each form As Form In Application.OpenForms
-                                                                           If Not TypeOf form Is frmMain AndAlso Not TypeOf form Is frmSerialNumber Then
+                                                                           If TypeOf form Is frmMain OrElse TypeOf form Is frmSerialNumber Then Continue For
+                                                                           If fileToChoose IsNot Nothing AndAlso form.AcceptButton IsNot Nothing Then
+                                                                               ' A file dialog: type the file name and accept.
+                                                                               For Each box As ComboBox In form.Controls.OfType(Of ComboBox)()
+                                                                                   If box.DropDownStyle <> ComboBoxStyle.DropDownList Then box.Text = fileToChoose
+                                                                               Next
+                                                                               form.AcceptButton.PerformClick()
+                                                                           Else
                                                                                messageBoxes.Add(form.Text)
                                                                                form.Close()
-                                                                               Exit For
                                                                            End If
+                                                                           Exit For
                                                                        Next
                                                                    End Sub
                                            closer.Start()
@@ -122,6 +130,15 @@ Public Class AppFixture
         messageBoxes.Clear()
         Return title
     End Function
+
+    ''' <summary>
+    ''' Runs the action and answers the file dialog that it opens with the file.
+    ''' </summary>
+    Public Shared Sub ChooseFile(ByVal file As String, ByVal action As Action)
+        fileToChoose = file
+        action()
+        fileToChoose = Nothing
+    End Sub
 
     Public Shared Function SavedValue(ByVal connection As String, ByVal name As String) As Object
         Using key As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\PriteVo\" & connection)

@@ -34,78 +34,8 @@ Partial Public Class frmMain
         thisCom.ConnectionType = "UDP"
 
         Dim netArgs As String = cPort.netSettings
-        Dim portArgs As String = cPort.portSettings
         Dim protocolArgs As String = cPort.protocolSettings
         Dim proxyArgs As String = cPort.proxySettings
-        Dim securityArgs As String = cPort.securitySettings
-        Dim signLines As String = cPort.signLines
-
-
-        StrTmp = Split(portArgs, ":")
-        If StrTmp.Length > 1 Then
-
-            ' The port kind is matched case-insensitively. Any other kind leaves isVirtual at its
-            ' default True and the name unset.
-            If StrTmp(0).ToLower = "real" Then
-                thisCom.isVirtual = False
-
-                If StrTmp.Length > 1 Then thisCom.Name = StrTmp(1)
-
-                If StrTmp.Length > 2 Then
-
-                    Dim TmpFirst() As String = Split(StrTmp(2), ",")
-                    ' The serial line needs at least baud and parity; a lone baud value sets
-                    ' nothing.
-                    If TmpFirst.Length > 1 Then
-                        thisCom.BaudRate = TmpFirst(0)
-                        If TmpFirst.Length > 1 Then
-                            ' An unknown parity letter leaves Parity as it was (empty by default),
-                            ' while an unknown or missing flow letter falls back to "None".
-                            Select Case TmpFirst(1)
-                                Case "N"
-                                    thisCom.Parity = "No parity"
-                                Case "O"
-                                    thisCom.Parity = "Odd"
-                                Case "E"
-                                    thisCom.Parity = "Even"
-                                Case "M"
-                                    thisCom.Parity = "Mark"
-                                Case "S"
-                                    thisCom.Parity = "Space"
-                            End Select
-                        End If
-                        If TmpFirst.Length > 2 Then thisCom.DateBits = TmpFirst(2)
-                        If TmpFirst.Length > 3 Then thisCom.StopBits = TmpFirst(3)
-                        If TmpFirst.Length > 4 Then
-                            Select Case TmpFirst(4)
-                                Case "X"
-                                    thisCom.FlowControl = "Xon/Xoff"
-                                Case "P"
-                                    thisCom.FlowControl = "Hardware"
-                                Case Else
-                                    thisCom.FlowControl = "None"
-                            End Select
-                        Else
-                            thisCom.FlowControl = "None"
-                        End If
-                    End If
-
-                End If
-
-                ' Any value other than "0" turns baud emulation on, including an empty field.
-                If StrTmp.Length > 3 Then thisCom.isBaudEmulation = IIf(StrTmp(3) = "0", False, True)
-
-            ElseIf StrTmp(0).ToLower = "virtual" Then
-                thisCom.isVirtual = True
-
-                If StrTmp.Length > 1 Then thisCom.Name = StrTmp(1)
-
-                ' Virtual ports have no serial line settings, so the emulation flag sits in the
-                ' third field.
-                thisCom.isBaudEmulation = IIf(StrTmp(2) = "0", False, True)
-            End If
-
-        End If
 
         ' UDP network text is "remote host:remote port:local port". DisableNagle is always False
         ' for UDP.
@@ -131,21 +61,7 @@ Partial Public Class frmMain
 
         End If
 
-        ' Six signal line values, in the order DSR, CTS, CD for set 0 and then set 1. Set 2 keeps
-        ' its default of 1.
-        StrTmp = Split(signLines, ":")
-        If StrTmp.Length > 1 Then
-
-            thisCom.DSR0 = StrTmp(0)
-            thisCom.CTS0 = StrTmp(1)
-            thisCom.CD0 = StrTmp(2)
-            thisCom.DSR1 = StrTmp(3)
-            thisCom.CTS1 = StrTmp(4)
-            thisCom.CD1 = StrTmp(5)
-
-        End If
-
-        GetSecurity(thisCom, securityArgs)
+        GetComSettings(thisCom, cPort)
 
         Return thisCom
     End Function
@@ -244,60 +160,97 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Reads what every port kind shares: the port text ("Real:port:baud,parity,data,stop[,X|,P]:emulation"
-    ''' or "Virtual:port:emulation"), the six signal line values and the security text.
+    ''' or "Virtual:port:emulation"), the six signal line values and the security text
+    ''' ("crypt.dll:auth.dll^password", the password through xorCipher, or "NONE").
     ''' </summary>
     Private Sub GetComSettings(ByVal thisCom As clsCom, ByVal cPort As vCom)
 
-        Dim StrTmp() As String = Split(cPort.portSettings, ":")
-        If StrTmp.Length > 2 Then
-            thisCom.isVirtual = (StrTmp(0).ToLower = "virtual")
-            thisCom.Name = StrTmp(1)
-            thisCom.isBaudEmulation = (StrTmp(StrTmp.Length - 1) <> "0")
-            If Not thisCom.isVirtual Then
-                Dim TmpFirst() As String = Split(StrTmp(2), ",")
-                If TmpFirst.Length > 3 Then
-                    thisCom.BaudRate = TmpFirst(0)
-                    Select Case TmpFirst(1)
-                        Case "N"
-                            thisCom.Parity = "No parity"
-                        Case "O"
-                            thisCom.Parity = "Odd"
-                        Case "E"
-                            thisCom.Parity = "Even"
-                        Case "M"
-                            thisCom.Parity = "Mark"
-                        Case "S"
-                            thisCom.Parity = "Space"
-                    End Select
-                    thisCom.DateBits = TmpFirst(2)
-                    thisCom.StopBits = TmpFirst(3)
-                    thisCom.FlowControl = "None"
-                    If TmpFirst.Length > 4 Then
-                        If TmpFirst(4) = "X" Then thisCom.FlowControl = "Xon/Xoff"
-                        If TmpFirst(4) = "P" Then thisCom.FlowControl = "Hardware"
+        Dim StrTmp() As String
+        Dim portArgs As String = cPort.portSettings
+        Dim securityArgs As String = cPort.securitySettings
+        Dim signLines As String = cPort.signLines
+
+        StrTmp = Split(portArgs, ":")
+        If StrTmp.Length > 1 Then
+
+            ' The port kind is matched case-insensitively. Any other kind leaves isVirtual at its
+            ' default True and the name unset.
+            If StrTmp(0).ToLower = "real" Then
+                thisCom.isVirtual = False
+
+                If StrTmp.Length > 1 Then thisCom.Name = StrTmp(1)
+
+                If StrTmp.Length > 2 Then
+
+                    Dim TmpFirst() As String = Split(StrTmp(2), ",")
+                    ' The serial line needs at least baud and parity; a lone baud value sets
+                    ' nothing.
+                    If TmpFirst.Length > 1 Then
+                        thisCom.BaudRate = TmpFirst(0)
+                        If TmpFirst.Length > 1 Then
+                            ' An unknown parity letter leaves Parity as it was (empty by default),
+                            ' while an unknown or missing flow letter falls back to "None".
+                            Select Case TmpFirst(1)
+                                Case "N"
+                                    thisCom.Parity = "No parity"
+                                Case "O"
+                                    thisCom.Parity = "Odd"
+                                Case "E"
+                                    thisCom.Parity = "Even"
+                                Case "M"
+                                    thisCom.Parity = "Mark"
+                                Case "S"
+                                    thisCom.Parity = "Space"
+                            End Select
+                        End If
+                        If TmpFirst.Length > 2 Then thisCom.DateBits = TmpFirst(2)
+                        If TmpFirst.Length > 3 Then thisCom.StopBits = TmpFirst(3)
+                        If TmpFirst.Length > 4 Then
+                            Select Case TmpFirst(4)
+                                Case "X"
+                                    thisCom.FlowControl = "Xon/Xoff"
+                                Case "P"
+                                    thisCom.FlowControl = "Hardware"
+                                Case Else
+                                    thisCom.FlowControl = "None"
+                            End Select
+                        Else
+                            thisCom.FlowControl = "None"
+                        End If
                     End If
+
                 End If
+
+                ' Any value other than "0" turns baud emulation on, including an empty field.
+                If StrTmp.Length > 3 Then thisCom.isBaudEmulation = IIf(StrTmp(3) = "0", False, True)
+
+            ElseIf StrTmp(0).ToLower = "virtual" Then
+                thisCom.isVirtual = True
+
+                If StrTmp.Length > 1 Then thisCom.Name = StrTmp(1)
+
+                ' Virtual ports have no serial line settings, so the emulation flag sits in the
+                ' third field.
+                thisCom.isBaudEmulation = IIf(StrTmp(2) = "0", False, True)
             End If
+
         End If
 
-        StrTmp = Split(cPort.signLines, ":")
-        If StrTmp.Length > 5 Then
+        ' Six signal line values, in the order DSR, CTS, CD for set 0 and then set 1. Set 2 keeps
+        ' its default of 1.
+        StrTmp = Split(signLines, ":")
+        If StrTmp.Length > 1 Then
+
             thisCom.DSR0 = StrTmp(0)
             thisCom.CTS0 = StrTmp(1)
             thisCom.CD0 = StrTmp(2)
             thisCom.DSR1 = StrTmp(3)
             thisCom.CTS1 = StrTmp(4)
             thisCom.CD1 = StrTmp(5)
+
         End If
 
-        GetSecurity(thisCom, cPort.securitySettings)
-    End Sub
-
-    ''' <summary>
-    ''' Security text is "crypt.dll:auth.dll^password", the password through xorCipher, or "NONE".
-    ''' </summary>
-    Private Sub GetSecurity(ByVal thisCom As clsCom, ByVal securityArgs As String)
-        Dim StrTmp() As String = Split(securityArgs, ":")
+        StrTmp = Split(securityArgs, ":")
         If StrTmp.Length > 1 Then
             thisCom.CryptDLL = StrTmp(0)
             Dim auth() As String = Split(StrTmp(1), "^")

@@ -314,14 +314,7 @@ Partial Public Class frmMain
                 If intLevel > 0 Then
                     ' Levels 1 to 3 all resolve to the connection node, so a port, status or host
                     ' child can be the selected node.
-                    Select Case intLevel
-                        Case 1
-                            tnSelectedNode = tv.SelectedNode
-                        Case 2
-                            tnSelectedNode = tv.SelectedNode.Parent
-                        Case 3
-                            tnSelectedNode = tv.SelectedNode.Parent.Parent
-                    End Select
+                    tnSelectedNode = SelectedConnection()
                     ' The old port name is the second word of the port node text. For example,
                     ' "Local COM3 [Virtual]" gives "COM3".
                     strOldConName = Split(tnSelectedNode.Nodes(0).Text, " ")(1).Trim
@@ -528,8 +521,8 @@ Partial Public Class frmMain
 #End Region
 #Region "Toolbar and Menu Click"
     ''' <summary>
-    ''' The connection node of the selection, resolved as btnUpdate resolves it; Nothing for the
-    ''' root or no selection.
+    ''' The connection node of the selection: levels 1 to 3 resolve to it; Nothing for the root or
+    ''' no selection.
     ''' </summary>
     Private Function SelectedConnection() As TreeNode
         If tv.SelectedNode Is Nothing Then Return Nothing

@@ -155,7 +155,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub SetReg(ByVal name As String, ByVal connType As String, ByVal netSettings As String, ByVal portSettings As String, _
      ByVal protocolSettings As String, ByVal proxySettings As String, ByVal securitySettings As String, ByVal signLines As String)
-        Using regKey As RegistryKey = Registry.LocalMachine.CreateSubKey(REG_MAIN_KEY & "\" & name)
+        Using regKey As RegistryKey = Registry.LocalMachine.CreateSubKey(RegConnKey(name))
             regKey.SetValue("connType", connType)
             regKey.SetValue("netSettings", netSettings)
             regKey.SetValue("portSettings", portSettings)
@@ -172,7 +172,7 @@ Partial Public Class frmMain
     Private Function GetRegCom(ByVal name As String) As vCom
         Dim com As New vCom
         com.regMainKey = name
-        Using regKey As RegistryKey = Registry.LocalMachine.OpenSubKey(REG_MAIN_KEY & "\" & name)
+        Using regKey As RegistryKey = Registry.LocalMachine.OpenSubKey(RegConnKey(name))
             com.connType = regKey.GetValue("connType", "")
             com.netSettings = regKey.GetValue("netSettings", "")
             com.portSettings = regKey.GetValue("portSettings", "")
@@ -185,9 +185,15 @@ Partial Public Class frmMain
     End Function
 
     Private Sub RemoveRegMainKey(ByVal name As String)
-        Using regKey As RegistryKey = Registry.LocalMachine.OpenSubKey(REG_MAIN_KEY, True)
-            If regKey IsNot Nothing Then regKey.DeleteSubKey(name, False)
-        End Using
+        Registry.LocalMachine.DeleteSubKey(RegConnKey(name), False)
     End Sub
+
+    ''' <summary>
+    ''' The registry key that keeps a connection. Under Mono a "/" in a key name, as in
+    ''' "/dev/ttyS0 [Server]", makes nested keys, so it is saved as "_"; COM names keep theirs.
+    ''' </summary>
+    Private Function RegConnKey(ByVal name As String) As String
+        Return REG_MAIN_KEY & "\" & name.Replace("/", "_")
+    End Function
 #End Region
 End Class

@@ -132,6 +132,32 @@ Public Class SavedConnectionTests
     End Sub
 
     <Fact>
+    Public Sub ARealPortWhoseNameHoldsASlashIsListedAgainAndDeleted()
+        AppFixture.OnUi(Sub()
+                            Dim main As frmMain = AppFixture.OpenEnabledMainWindow()
+                            If Not main.cboCom.Items.Contains("/dev/ttyS0") Then main.cboCom.Items.Add("/dev/ttyS0")
+                            main.chkVsp.Checked = False
+                            main.cboCom.SelectedItem = "/dev/ttyS0"
+                            main.rbServer.Checked = True
+                            main.txtRemotePort.Text = "5031"
+                            main.btnCreate.PerformClick()
+                            AppFixture.WaitForService("ADD /dev/ttyS0 [Server]#")
+
+                            main = AppFixture.OpenEnabledMainWindow()
+                            Dim conn As TreeNode = main.tv.Nodes(0).Nodes.Cast(Of TreeNode).Single(Function(n) "/dev/ttyS0".Equals(n.Nodes(0).Tag))
+                            Assert.StartsWith("Local /dev/ttyS0 [Real", conn.Nodes(0).Text)
+                            main.tv.SelectedNode = conn
+                            main.tbtnEdit.PerformClick()
+                            Assert.Equal("/dev/ttyS0", main.cboCom2.SelectedItem)
+                            main.tbtnDelete.PerformClick()
+
+                            AppFixture.WaitForService("DELETE /dev/ttyS0 [Server]! -> OK!")
+                            Assert.DoesNotContain(main.tv.Nodes(0).Nodes.Cast(Of TreeNode), Function(n) conn Is n)
+                            Assert.DoesNotContain(Registry.LocalMachine.OpenSubKey("SOFTWARE\PriteVo").GetSubKeyNames(), Function(n) n.ToLower.Contains("ttys0"))
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DeleteAllRemovesEveryConnection()
         AppFixture.OnUi(Sub()
                             Dim main As frmMain = AppFixture.OpenEnabledMainWindow()

@@ -1,9 +1,9 @@
 <Collection("App")>
 Public Class SavedConnectionTests
 
-    Private Shared Sub CreateServer(ByVal main As frmMain, ByVal port As String, ByVal tcpPort As String)
+    Private Shared Sub CreateServer(ByVal main As frmMain, ByVal port As String, ByVal tcpPort As String, Optional ByVal isVirtual As Boolean = True)
         main.tabMain.SelectedTab = main.tpCreateMain
-        main.chkVsp.Checked = True
+        main.chkVsp.Checked = isVirtual
         main.cboCom.SelectedItem = port
         main.rbServer.Checked = True
         main.txtRemotePort.Text = tcpPort
@@ -136,11 +136,7 @@ Public Class SavedConnectionTests
         AppFixture.OnUi(Sub()
                             Dim main As frmMain = AppFixture.OpenEnabledMainWindow()
                             If Not main.cboCom.Items.Contains("/dev/ttyS0") Then main.cboCom.Items.Add("/dev/ttyS0")
-                            main.chkVsp.Checked = False
-                            main.cboCom.SelectedItem = "/dev/ttyS0"
-                            main.rbServer.Checked = True
-                            main.txtRemotePort.Text = "5031"
-                            main.btnCreate.PerformClick()
+                            CreateServer(main, "/dev/ttyS0", "5031", False)
                             AppFixture.WaitForService("ADD /dev/ttyS0 [Server]#")
 
                             main = AppFixture.OpenEnabledMainWindow()

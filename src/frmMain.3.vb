@@ -45,7 +45,7 @@ Partial Public Class frmMain
             thisCom.RemoteHost = StrTmp(0)
             thisCom.RemotePort = StrTmp(1)
             thisCom.DisableNagle = False
-            thisCom.LocalPort = StrTmp(2)
+            If StrTmp.Length > 2 Then thisCom.LocalPort = StrTmp(2)
 
         End If
 
@@ -231,7 +231,7 @@ Partial Public Class frmMain
 
                 ' Virtual ports have no serial line settings, so the emulation flag sits in the
                 ' third field.
-                thisCom.isBaudEmulation = IIf(StrTmp(2) = "0", False, True)
+                If StrTmp.Length > 2 Then thisCom.isBaudEmulation = IIf(StrTmp(2) = "0", False, True)
             End If
 
         End If
@@ -316,7 +316,7 @@ Partial Public Class frmMain
                             newNode.Nodes.Add("Protocol: Unknown")
                         End If
                         ' Maximum clients comes from the third protocol field.
-                        If StrTmp.Length > 1 Then
+                        If StrTmp.Length > 2 Then
                             newNode.Nodes.Add("Maximum client connections: " & StrTmp(2))
                         Else
                             newNode.Nodes.Add("Maximum client connections: 0")
@@ -373,7 +373,7 @@ Partial Public Class frmMain
                     If StrTmp.Length > 1 Then
                         newNode.Nodes.Add("Server address: " & StrTmp(0) & ":" & StrTmp(1))
                         If mPort < CUShort(StrTmp(1)) Then mPort = StrTmp(1)
-                        newNode.Nodes.Add("Listening port: " & StrTmp(2))
+                        newNode.Nodes.Add("Listening port: " & If(StrTmp.Length > 2, StrTmp(2), "Unknown"))
                     Else
                         newNode.Nodes.Add("Server address: Unknown")
                         newNode.Nodes.Add("Listening port: Unknown")
@@ -464,20 +464,20 @@ Partial Public Class frmMain
                     ' Local TCP Port : (0-65535)
                     ' 
                     StrTmp = Split(Com.netSettings, ":")
-                    If StrTmp.Length > 0 Then
+                    If StrTmp.Length > 1 Then
                         rootNode.Nodes(1).Text = "Local TCP Port: " & StrTmp(1)
                     End If
                     StrTmp = Split(Com.protocolSettings, ":")
-                    If StrTmp.Length > 0 Then
+                    If StrTmp.Length > 1 Then
                         rootNode.Nodes(3).Text = "Protocol: " & StrTmp(0)
                     Else
                         rootNode.Nodes(3).Text = "Protocol: Unknown"
                     End If
                     ' The second protocol field decides the shown server state: "1" shows
                     ' Disconnected, and anything else shows Listening.
-                    rootNode.Nodes(2).Text = "Net status: " & IIf(StrTmp(1) = "1", "Disconnected", "Listening")
+                    If StrTmp.Length > 1 Then rootNode.Nodes(2).Text = "Net status: " & IIf(StrTmp(1) = "1", "Disconnected", "Listening")
 
-                    If StrTmp.Length > 1 Then
+                    If StrTmp.Length > 2 Then
                         rootNode.Nodes(4).Text = "Maximum client connections: " & StrTmp(2)
                     Else
                         rootNode.Nodes(4).Text = "Maximum client connections: 0"
@@ -519,7 +519,7 @@ Partial Public Class frmMain
                     Else
                         rootNode.Nodes(1).Text = "Server address: Unknown"
                     End If
-                    rootNode.Nodes(2).Text = "Listening port: " & StrTmp(2)
+                    rootNode.Nodes(2).Text = "Listening port: " & If(StrTmp.Length > 2, StrTmp(2), "Unknown")
                     rootNode.Nodes(3).Text = "Net status: Connected"
 
                     StrTmp = Split(Com.protocolSettings, ":")

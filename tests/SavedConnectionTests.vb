@@ -41,6 +41,18 @@ Public Class SavedConnectionTests
         Return New String() {added.Substring(("ADD " & key).Length), modified.Substring(("MODIFY " & key & "#" & key).Length)}
     End Function
 
+    Private Shared Sub SaveServer(ByVal name As String, ByVal portSettings As String, ByVal protocolSettings As String)
+        Using key As RegistryKey = Registry.LocalMachine.CreateSubKey("SOFTWARE\PriteVo\" & name)
+            key.SetValue("connType", "SERVER")
+            key.SetValue("netSettings", ":5015:1:0:7000:1000:0")
+            key.SetValue("portSettings", portSettings)
+            key.SetValue("protocolSettings", protocolSettings)
+            key.SetValue("proxySettings", "NONE::0:0::1:")
+            key.SetValue("securitySettings", "NONE")
+            key.SetValue("signLines", "0:0:0:1:1:1")
+        End Using
+    End Sub
+
     <Fact>
     Public Sub RestartListsTheSavedConnections()
         AppFixture.OnUi(Sub()
@@ -57,6 +69,23 @@ Public Class SavedConnectionTests
                             Assert.Equal("hostB:4101 - Disconnected", hosts.Nodes(1).Text)
                             Assert.Equal("Server address: hostU:9013", AppFixture.ConnectionNode(main, "COM13 [UDP]").Nodes(1).Text)
                             Assert.Equal("9014", main.txtRemotePort.Text)
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SavedSettingsWithoutTheirLastFieldsAreListedAndEdited()
+        AppFixture.OnUi(Sub()
+                            SaveServer("COM19 [Server]", "Virtual:COM19", "RAW:1")
+                            Try
+                                Dim main As frmMain = AppFixture.OpenEnabledMainWindow()
+                                Dim conn As TreeNode = AppFixture.ConnectionNode(main, "COM19 [Server]")
+                                Assert.Equal("Maximum client connections: 0", conn.Nodes(4).Text)
+                                main.tv.SelectedNode = conn
+                                main.tbtnEdit.PerformClick()
+                                Assert.Equal("COM19", main.cboCom2.SelectedItem)
+                            Finally
+                                Registry.LocalMachine.DeleteSubKey("SOFTWARE\PriteVo\COM19 [Server]")
+                            End Try
                         End Sub)
     End Sub
 
@@ -173,15 +202,7 @@ Public Class SavedConnectionTests
     Public Sub DeleteRefusedByTheServiceLeavesTheConnection()
         AppFixture.OnUi(Sub()
                             ' Saved, but unknown to the service.
-                            Using key As RegistryKey = Registry.LocalMachine.CreateSubKey("SOFTWARE\PriteVo\COM15 [Server]")
-                                key.SetValue("connType", "SERVER")
-                                key.SetValue("netSettings", ":5015:1:0:7000:1000:0")
-                                key.SetValue("portSettings", "Virtual:COM15:0")
-                                key.SetValue("protocolSettings", "RAW:0:4:0:0")
-                                key.SetValue("proxySettings", "NONE::0:0::1:")
-                                key.SetValue("securitySettings", "NONE")
-                                key.SetValue("signLines", "0:0:0:1:1:1")
-                            End Using
+                            SaveServer("COM15 [Server]", "Virtual:COM15:0", "RAW:0:4:0:0")
                             Dim main As frmMain = AppFixture.OpenEnabledMainWindow()
                             main.tv.SelectedNode = AppFixture.ConnectionNode(main, "COM15 [Server]")
                             Dim shown As String = AppFixture.CloseMessageBox(Sub() main.cmDelete.PerformClick())

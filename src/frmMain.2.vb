@@ -514,6 +514,8 @@ Partial Public Class frmMain
                     Else
                         MessageBox.Show("Unknown error occurs." & vbCrLf & strResult, "Modification error", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
+                Else
+                    btnUpdate.Enabled = True
                 End If
                 tmrState.Start()
         End Select

@@ -141,6 +141,10 @@ Public Class SavedConnectionTests
                                 Assert.Equal(sent(0), sent(1))
                             Next
                             Assert.Contains("#Real:COM22:19200,E,7,2,P:0#RAW:1:3000:2:0#hostA:4100:", AppFixture.WaitForService("MODIFY COM22"))
+                            ' With the root selected nothing is sent, and the button stays usable.
+                            main.tv.SelectedNode = main.tv.Nodes(0)
+                            main.btnUpdate.PerformClick()
+                            Assert.True(main.btnUpdate.Enabled)
                         End Sub)
     End Sub
 

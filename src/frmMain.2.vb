@@ -47,18 +47,18 @@ Partial Public Class frmMain
                 If chkVsp.Checked = False Then
                     'Not use VSP, it's real connection.
                     tnComNode = tnRootNode.Nodes.Add("Local " & cboCom.Text & " [Real: " & cboBaud.Text & "," & _
-                    cboParity.Text.Substring(0, 1) & "," & cboDataBit.Text & "," & cboStopBit.Text & "," & cboFlow.Text.Substring(0, 1) & "]")
+                    cboParity.Text.Substring(0, 1) & "," & cboDataBit.Text & "," & cboStopBit.Text)
                     ' Real port string is "Real:port:baud,parity,data,stop[,X|,P]:emulation", for
-                    ' example "Real:COM3:9600,N,8,1:0". Parity and flow must have non-empty text
-                    ' for Substring.
+                    ' example "Real:COM3:9600,N,8,1:0". Parity must have non-empty text for
+                    ' Substring.
                     strPortSettings = "Real:" & cboCom.Text & ":" & cboBaud.Text & "," & cboParity.Text.Substring(0, 1) & "," & _
                     cboDataBit.Text & "," & cboStopBit.Text
                     If cboFlow.SelectedIndex > 0 Then 'with flow control.
                         If cboFlow.SelectedIndex = 1 Then 'Xon/Xoff
-                            tnComNode.Text &= ",X"
+                            tnComNode.Text &= ",X]"
                             strPortSettings &= ",X"
                         ElseIf cboFlow.SelectedIndex = 2 Then 'RTS/CTS
-                            tnComNode.Text &= ",P"
+                            tnComNode.Text &= ",P]"
                             strPortSettings &= ",P"
                         End If
                     Else

@@ -1256,7 +1256,7 @@ Partial Class frmMain
         Me.cboBaud.Enabled = False
         Me.cboBaud.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboBaud.FormattingEnabled = True
-        Me.cboBaud.Items.AddRange(New Object() {"110", "300", "600", "1200", "4800", "2400", "9600", "1400", "19200", "38400", "56000", "57600", "115200", "128000", "256000"})
+        Me.cboBaud.Items.AddRange(New Object() {"110", "300", "600", "1200", "4800", "2400", "9600", "14400", "19200", "38400", "56000", "57600", "115200", "128000", "256000"})
         Me.cboBaud.Location = New System.Drawing.Point(220, 92)
         Me.cboBaud.Margin = New System.Windows.Forms.Padding(1)
         Me.cboBaud.Name = "cboBaud"
@@ -2542,6 +2542,7 @@ Partial Class frmMain
         Me.numSend2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.numSend2.Location = New System.Drawing.Point(291, 42)
         Me.numSend2.Margin = New System.Windows.Forms.Padding(1)
+        Me.numSend2.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numSend2.Name = "numSend2"
         Me.numSend2.Size = New System.Drawing.Size(53, 21)
         Me.numSend2.TabIndex = 3
@@ -2705,7 +2706,7 @@ Partial Class frmMain
         Me.cboBaud2.Enabled = False
         Me.cboBaud2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboBaud2.FormattingEnabled = True
-        Me.cboBaud2.Items.AddRange(New Object() {"110", "300", "600", "1200", "4800", "2400", "9600", "1400", "19200", "38400", "56000", "57600", "115200", "128000", "256000"})
+        Me.cboBaud2.Items.AddRange(New Object() {"110", "300", "600", "1200", "4800", "2400", "9600", "14400", "19200", "38400", "56000", "57600", "115200", "128000", "256000"})
         Me.cboBaud2.Location = New System.Drawing.Point(220, 92)
         Me.cboBaud2.Margin = New System.Windows.Forms.Padding(1)
         Me.cboBaud2.Name = "cboBaud2"

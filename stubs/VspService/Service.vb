@@ -9,8 +9,9 @@ Module Service
 
     Sub Main()
         Console.WriteLine("VSP stand-in service listening on pipe VSPService")
+        Dim listener As New NamedPipeServerStream("VSPService", PipeDirection.InOut, 2)
         Do
-            Using pipe As New NamedPipeServerStream("VSPService", PipeDirection.InOut)
+            Using pipe As NamedPipeServerStream = listener
                 pipe.WaitForConnection()
                 Dim reader As New StreamReader(pipe)
                 Dim writer As New StreamWriter(pipe)
@@ -23,6 +24,9 @@ Module Service
                     ' Wait until the caller has read the reply and closed its end.
                     reader.ReadLine()
                 End If
+                ' The next instance listens before this one closes, so a command sent right after
+                ' this one is not refused.
+                listener = New NamedPipeServerStream("VSPService", PipeDirection.InOut, 2)
             End Using
         Loop
     End Sub

@@ -41,10 +41,10 @@ Public Class SavedConnectionTests
         Return New String() {added.Substring(("ADD " & key).Length), modified.Substring(("MODIFY " & key & "#" & key).Length)}
     End Function
 
-    Private Shared Sub SaveServer(ByVal name As String, ByVal portSettings As String, ByVal protocolSettings As String)
+    Private Shared Sub SaveConnection(ByVal name As String, ByVal connType As String, ByVal netSettings As String, ByVal portSettings As String, ByVal protocolSettings As String)
         Using key As RegistryKey = Registry.LocalMachine.CreateSubKey("SOFTWARE\PriteVo\" & name)
-            key.SetValue("connType", "SERVER")
-            key.SetValue("netSettings", ":5015:1:0:7000:1000:0")
+            key.SetValue("connType", connType)
+            key.SetValue("netSettings", netSettings)
             key.SetValue("portSettings", portSettings)
             key.SetValue("protocolSettings", protocolSettings)
             key.SetValue("proxySettings", "NONE::0:0::1:")
@@ -75,16 +75,20 @@ Public Class SavedConnectionTests
     <Fact>
     Public Sub SavedSettingsWithoutTheirLastFieldsAreListedAndEdited()
         AppFixture.OnUi(Sub()
-                            SaveServer("COM19 [Server]", "Virtual:COM19", "RAW:1")
+                            SaveConnection("COM19 [Server]", "SERVER", ":5019:1:0:7000:1000:0", "Virtual:COM19", "RAW:1")
+                            SaveConnection("COM20 [UDP]", "UDP", "hostU:5020", "Virtual:COM20:0", "RAW:0:0:0")
                             Try
                                 Dim main As frmMain = AppFixture.OpenEnabledMainWindow()
-                                Dim conn As TreeNode = AppFixture.ConnectionNode(main, "COM19 [Server]")
-                                Assert.Equal("Maximum client connections: 0", conn.Nodes(4).Text)
-                                main.tv.SelectedNode = conn
-                                main.tbtnEdit.PerformClick()
-                                Assert.Equal("COM19", main.cboCom2.SelectedItem)
+                                Assert.Equal("Maximum client connections: 0", AppFixture.ConnectionNode(main, "COM19 [Server]").Nodes(4).Text)
+                                Assert.Equal("Listening port: Unknown", AppFixture.ConnectionNode(main, "COM20 [UDP]").Nodes(2).Text)
+                                For Each key As String In New String() {"COM19 [Server]", "COM20 [UDP]"}
+                                    main.tv.SelectedNode = AppFixture.ConnectionNode(main, key)
+                                    main.tbtnEdit.PerformClick()
+                                    Assert.Equal(key.Split(" "c)(0), main.cboCom2.SelectedItem)
+                                Next
                             Finally
                                 Registry.LocalMachine.DeleteSubKey("SOFTWARE\PriteVo\COM19 [Server]")
+                                Registry.LocalMachine.DeleteSubKey("SOFTWARE\PriteVo\COM20 [UDP]")
                             End Try
                         End Sub)
     End Sub
@@ -206,7 +210,7 @@ Public Class SavedConnectionTests
     Public Sub DeleteRefusedByTheServiceLeavesTheConnection()
         AppFixture.OnUi(Sub()
                             ' Saved, but unknown to the service.
-                            SaveServer("COM15 [Server]", "Virtual:COM15:0", "RAW:0:4:0:0")
+                            SaveConnection("COM15 [Server]", "SERVER", ":5015:1:0:7000:1000:0", "Virtual:COM15:0", "RAW:0:4:0:0")
                             Dim main As frmMain = AppFixture.OpenEnabledMainWindow()
                             main.tv.SelectedNode = AppFixture.ConnectionNode(main, "COM15 [Server]")
                             Dim shown As String = AppFixture.CloseMessageBox(Sub() main.cmDelete.PerformClick())

@@ -114,7 +114,7 @@ Public Class clsClientCom
         End Set
     End Property
 
-    Public Property KaInerval() As Short
+    Public Property KaInterval() As Short
         Get
             Return _KaInterval
         End Get

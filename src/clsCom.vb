@@ -115,10 +115,7 @@ Public Class clsCom
         End Set
     End Property
 
-    ''' <summary>
-    ''' DateBits reads and writes the data bits value.
-    ''' </summary>
-    Public Property DateBits() As String
+    Public Property DataBits() As String
         Get
             Return _dataBits
         End Get

@@ -108,7 +108,7 @@ Public Class clsServerCom
         End Set
     End Property
 
-    Public Property KaInerval() As Short
+    Public Property KaInterval() As Short
         Get
             Return _KaInterval
         End Get

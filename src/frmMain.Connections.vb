@@ -13,7 +13,7 @@ Partial Public Class frmMain
         Dim strPortSettings As String = ""
         Dim strNetSettings As String = ""
         Dim strProxySettings As String = ""
-        Dim strComNumber As String = ""
+        Dim strConnKey As String = ""
         Dim strSignLines As String = ""
         Dim strSecuritySettings As String = ""
         Dim strProtocolSettings As String = ""
@@ -89,7 +89,7 @@ Partial Public Class frmMain
                     tnRootNode.Nodes.Add("Sent: 0 Bytes")
                     tnRootNode.Nodes.Add("Received: 0 Bytes")
                     strConnType = "SERVER"
-                    strComNumber = "Server"
+                    strConnKey = "Server"
                     tnRootNode.Tag = "Server"
                     ' Server net string is ":port:nagle:ka:kaMs:repMs:noActMs". The host field
                     ' before the port stays empty. A checked Nagle box sends "0". Seconds become
@@ -117,7 +117,7 @@ Partial Public Class frmMain
                     strProxySettings = "NONE::0:0::1:"
                 ElseIf rbClient.Checked = True Then 'Client
                     strConnType = "CLIENT"
-                    strComNumber = "Client"
+                    strConnKey = "Client"
                     tnRootNode.Tag = "Client"
                     strNetSettings = ""
                     Dim tnClientNode As New TreeNode
@@ -194,7 +194,7 @@ Partial Public Class frmMain
                     tnRootNode.Nodes.Add("Received: 0 Bytes")
                 ElseIf rbUdp.Checked = True Then 'UDP
                     strConnType = "UDP"
-                    strComNumber = "UDP"
+                    strConnKey = "UDP"
                     tnRootNode.Tag = "UDP"
                     ' UDP net string is "remoteIP:remotePort:localPort". Without a local port, it
                     ' listens on the remote port.
@@ -250,13 +250,13 @@ Partial Public Class frmMain
                 cboCts1.SelectedIndex.ToString & ":" & _
                 cboCd1.SelectedIndex.ToString
                 ' The connection key becomes the port plus the type, for example "COM3 [Server]".
-                strComNumber = cboCom.Text & " [" & strComNumber & "]"
-                Dim regMainKey As String = ""
+                strConnKey = cboCom.Text & " [" & strConnKey & "]"
+                Dim strCmd As String = ""
                 ' Only the client sends the "|" form. The server and UDP net strings are single
                 ' lines, so they go out unchanged.
                 If rbClient.Checked = True Then
                     'combine the commands
-                    regMainKey = "ADD " & strComNumber & "#" & _
+                    strCmd = "ADD " & strConnKey & "#" & _
                     strConnType & "#" & _
                     strPortSettings & "#" & _
                     strProtocolSettings & "#" & _
@@ -266,7 +266,7 @@ Partial Public Class frmMain
                     strSignLines & "!"
                 Else
                     'combine the commands
-                    regMainKey = "ADD " & strComNumber & "#" & _
+                    strCmd = "ADD " & strConnKey & "#" & _
                     strConnType & "#" & _
                     strPortSettings & "#" & _
                     strProtocolSettings & "#" & _
@@ -276,7 +276,7 @@ Partial Public Class frmMain
                     strSignLines & "!"
                 End If
                 ' SendCommand's reply is "OK!", "ERROR!", or other text shown to the user as is.
-                strResult = SendCommand(regMainKey)
+                strResult = SendCommand(strCmd)
                 If strResult = "OK!" Then
                     'make the current selected node
                     SetReg(strConnName, strConnType, strNetSettings, strPortSettings, strProtocolSettings, strProxySettings, strSecuritySettings, strSignLines)
@@ -306,8 +306,8 @@ Partial Public Class frmMain
                 ' SelectedNode must be set; at level 0, the root, nothing is sent.
                 Dim intLevel As Int16 = tv.SelectedNode.Level
                 Dim tnSelectedNode As New TreeNode
-                Dim strNewConName As String = ""
-                Dim strOldConName As String = ""
+                Dim strOldConnKey As String = ""
+                Dim strOldPort As String = ""
                 Dim strResult As String
                 Dim strCmd As String
                 Dim intIndex As Integer
@@ -317,7 +317,7 @@ Partial Public Class frmMain
                     tnSelectedNode = SelectedConnection()
                     ' The old port name is the second word of the port node text. For example,
                     ' "Local COM3 [Virtual]" gives "COM3".
-                    strOldConName = Split(tnSelectedNode.Nodes(0).Text, " ")(1).Trim
+                    strOldPort = Split(tnSelectedNode.Nodes(0).Text, " ")(1).Trim
                     'Create exact connection form.
                     If chkVsp2.Checked = False Then
                         'Not use VSP, it's real connection.
@@ -337,8 +337,8 @@ Partial Public Class frmMain
                         tnSelectedNode.Nodes(6).Text = "Encryption: " & IIf(chkEnEnc2.Checked = True, "Enabled", "Disabled")
                         tnSelectedNode.Nodes(7).Text = "Authorization: " & IIf(chkReqPwd2.Checked = True, "Enabled", "Disabled")
                         strConnType = "SERVER"
-                        strComNumber = "Server"
-                        strNewConName = strOldConName & " [Server]"
+                        strConnKey = "Server"
+                        strOldConnKey = strOldPort & " [Server]"
                         strNetSettings = ":" & txtRemotePort2.Text & ":" _
                         & IIf(chkNagle2.Checked = True, "0", "1") & ":" _
                         & IIf(chkKa2.Checked = True, "1", "0") & ":" _
@@ -362,8 +362,8 @@ Partial Public Class frmMain
                         strProxySettings = "NONE::0:0::1:"
                     ElseIf rbClient2.Checked = True Then 'Client
                         strConnType = "CLIENT"
-                        strComNumber = "Client"
-                        strNewConName = strOldConName & " [Client]"
+                        strConnKey = "Client"
+                        strOldConnKey = strOldPort & " [Client]"
                         strNetSettings = ""
                         If lvIpList2.Items.Count > 0 Then
                             For intIndex = 0 To lvIpList2.Items.Count - 1
@@ -416,27 +416,27 @@ Partial Public Class frmMain
                         tnSelectedNode.Nodes(4).Text = "Authorization: " & IIf(chkReqPwd2.Checked = True, "Enabled", "Disabled")
                     ElseIf rbUdp2.Checked = True Then 'UDP
                         strConnType = "UDP"
-                        strComNumber = "UDP"
-                        strNewConName = strOldConName & " [UDP]"
+                        strConnKey = "UDP"
+                        strOldConnKey = strOldPort & " [UDP]"
                         strNetSettings = txtRemoteIp2.Text.Trim & ":" & _
                         txtRemotePort2.Text & ":" & _
                         IIf(chkLocalPort2.Checked = True, txtLocalPort2.Text, txtRemotePort2.Text)
                         'Write raw/read
-                        Dim W_R As String = ""
+                        Dim strWR As String = ""
                         If cboRead2.SelectedIndex = 0 Then 'onNewConnection.write
                             If cboWrite2.SelectedIndex = 0 Then 'onRead
-                                W_R = "0"
+                                strWR = "0"
                             Else
-                                W_R = "1"
+                                strWR = "1"
                             End If
                         Else
                             If cboWrite2.SelectedIndex = 0 Then 'onRead
-                                W_R = "2"
+                                strWR = "2"
                             Else
-                                W_R = "3"
+                                strWR = "3"
                             End If
                         End If
-                        strProtocolSettings = "RAW:" & txtUdpCon2.Text & ":" & W_R & ":" & cboUdpCon2.SelectedIndex
+                        strProtocolSettings = "RAW:" & txtUdpCon2.Text & ":" & strWR & ":" & cboUdpCon2.SelectedIndex
                         strProxySettings = "NONE::0:0::1"
                         ' The UDP layout from Create is 0 port, 1 server address, 2 listening
                         ' port.
@@ -456,15 +456,15 @@ Partial Public Class frmMain
                         strSecuritySettings = "NONE"
                     End If
                     'get new connection name
-                    strComNumber = cboCom2.Text & " [" & strComNumber & "]"
+                    strConnKey = cboCom2.Text & " [" & strConnKey & "]"
                     strCmd = ""
                     'combine the commands
                     'for CLIENT, the net settings are built from the lvIpList2 items.
                     If rbClient2.Checked = True Then
                         ' MODIFY carries one more leading field than ADD. It sends the old port
                         ' name with the new type, then the new port name with the new type.
-                        strCmd = "MODIFY " & strNewConName & "#" & _
-                        strComNumber & "#" & _
+                        strCmd = "MODIFY " & strOldConnKey & "#" & _
+                        strConnKey & "#" & _
                         strConnType & "#" & _
                         strPortSettings & "#" & _
                         strProtocolSettings & "#" & _
@@ -473,8 +473,8 @@ Partial Public Class frmMain
                         strSecuritySettings & "#" & _
                         strSignLines & "!"
                     Else
-                        strCmd = "MODIFY " & strNewConName & "#" & _
-                        strComNumber & "#" & _
+                        strCmd = "MODIFY " & strOldConnKey & "#" & _
+                        strConnKey & "#" & _
                         strConnType & "#" & _
                         strPortSettings & "#" & _
                         strProtocolSettings & "#" & _
@@ -487,9 +487,9 @@ Partial Public Class frmMain
                     btnUpdate.Enabled = True
                     If strResult = "OK!" Then
                         'Title is changed.
-                        If strNewConName.ToUpper <> strComNumber.ToUpper Then
+                        If strOldConnKey.ToUpper <> strConnKey.ToUpper Then
                             'if real port is changed, we shall change reg
-                            RemoveRegMainKey(strNewConName)
+                            RemoveRegMainKey(strOldConnKey)
                         End If
                         'modify the name of the item
                         Dim udt As New vCom
@@ -565,7 +565,7 @@ Partial Public Class frmMain
         If Not thisCom.isVirtual Then
             cboBaud2.SelectedItem = thisCom.BaudRate
             cboParity2.SelectedItem = thisCom.Parity
-            cboDataBit2.SelectedItem = thisCom.DateBits
+            cboDataBit2.SelectedItem = thisCom.DataBits
             cboStopBit2.SelectedItem = thisCom.StopBits
             cboFlow2.SelectedItem = thisCom.FlowControl
         End If
@@ -601,7 +601,7 @@ Partial Public Class frmMain
             Dim tcpCom As Object = thisCom
             chkNagle2.Checked = tcpCom.isDisableNagle
             chkKa2.Checked = tcpCom.isKeepAlive
-            numKa2.Value = tcpCom.KaInerval
+            numKa2.Value = tcpCom.KaInterval
             numRep2.Value = tcpCom.KaReInterval
             chkNoAct2.Checked = (tcpCom.NoActivityInterval > 0)
             If chkNoAct2.Checked Then numNoAct2.Value = tcpCom.NoActivityInterval

@@ -137,7 +137,7 @@ Partial Public Class frmMain
         If StrTmp.Length > 6 Then
             thisCom.isDisableNagle = (StrTmp(2) = "0")
             thisCom.isKeepAlive = (StrTmp(3) = "1")
-            thisCom.KaInerval = StrTmp(4) / 1000
+            thisCom.KaInterval = StrTmp(4) / 1000
             thisCom.KaReInterval = StrTmp(5) / 1000
             thisCom.NoActivityInterval = StrTmp(6) / 1000
         End If
@@ -182,15 +182,15 @@ Partial Public Class frmMain
 
                 If StrTmp.Length > 2 Then
 
-                    Dim TmpFirst() As String = Split(StrTmp(2), ",")
+                    Dim lineSettings() As String = Split(StrTmp(2), ",")
                     ' The serial line needs at least baud and parity; a lone baud value sets
                     ' nothing.
-                    If TmpFirst.Length > 1 Then
-                        thisCom.BaudRate = TmpFirst(0)
-                        If TmpFirst.Length > 1 Then
+                    If lineSettings.Length > 1 Then
+                        thisCom.BaudRate = lineSettings(0)
+                        If lineSettings.Length > 1 Then
                             ' An unknown parity letter leaves Parity as it was (empty by default),
                             ' while an unknown or missing flow letter falls back to "None".
-                            Select Case TmpFirst(1)
+                            Select Case lineSettings(1)
                                 Case "N"
                                     thisCom.Parity = "No parity"
                                 Case "O"
@@ -203,10 +203,10 @@ Partial Public Class frmMain
                                     thisCom.Parity = "Space"
                             End Select
                         End If
-                        If TmpFirst.Length > 2 Then thisCom.DateBits = TmpFirst(2)
-                        If TmpFirst.Length > 3 Then thisCom.StopBits = TmpFirst(3)
-                        If TmpFirst.Length > 4 Then
-                            Select Case TmpFirst(4)
+                        If lineSettings.Length > 2 Then thisCom.DataBits = lineSettings(2)
+                        If lineSettings.Length > 3 Then thisCom.StopBits = lineSettings(3)
+                        If lineSettings.Length > 4 Then
+                            Select Case lineSettings(4)
                                 Case "X"
                                     thisCom.FlowControl = "Xon/Xoff"
                                 Case "P"
@@ -267,7 +267,7 @@ Partial Public Class frmMain
 
         ' Port text without a colon has no name field, so the user is told and no node is added.
         If InStr(com.portSettings, ":") > 0 Then
-            Dim str As String = Split(com.portSettings, ":")(1)
+            Dim strPort As String = Split(com.portSettings, ":")(1)
             Dim StrTmp() As String
             Dim newNode As TreeNode
             Dim subNode As New TreeNode
@@ -277,13 +277,13 @@ Partial Public Class frmMain
 
             ' An empty port name is shown as "0" and always reported as created. The Tag stores
             ' the shown name, so it is "0" here.
-            If str.Length = 0 Then
-                str = "0"
-                subNode = newNode.Nodes.Add("Local " + str + " [" + Replace(com.portSettings, ":" + str, "") + "]")
+            If strPort.Length = 0 Then
+                strPort = "0"
+                subNode = newNode.Nodes.Add("Local " + strPort + " [" + Replace(com.portSettings, ":" + strPort, "") + "]")
                 subNode.Nodes.Add("Port status: Created")
             Else
-                subNode = newNode.Nodes.Add("Local " + str + " [" + Replace(com.portSettings, ":" + str, "") + "]")
-                If isComIn(str, comsInSys) Then
+                subNode = newNode.Nodes.Add("Local " + strPort + " [" + Replace(com.portSettings, ":" + strPort, "") + "]")
+                If isComIn(strPort, comsInSys) Then
                     subNode.Nodes.Add("Port status: Created")
                 Else
                     subNode.Nodes.Add("Port status: Not created")
@@ -291,7 +291,7 @@ Partial Public Class frmMain
             End If
 
 
-            subNode.Tag = str
+            subNode.Tag = strPort
 
             ' make sub nodes
             Select Case com.connType.ToLower
@@ -430,7 +430,7 @@ Partial Public Class frmMain
 
         If InStr(Com.portSettings, ":") > 0 Then
 
-            Dim str As String = Split(Com.portSettings, ":")(1)
+            Dim strPort As String = Split(Com.portSettings, ":")(1)
             Dim j As Short = 0
             Dim StrTmp() As String
 
@@ -443,14 +443,14 @@ Partial Public Class frmMain
 
             ' The Tag is set before the empty-name substitution, so an empty name stays empty in
             ' the Tag here.
-            rootNode.Nodes(0).Tag = str
-            If str.Length = 0 Then
-                str = "0"
-                rootNode.Nodes(0).Text = "Local " + str + " [" + Replace(Com.portSettings, ":" + str, "") + "]"
+            rootNode.Nodes(0).Tag = strPort
+            If strPort.Length = 0 Then
+                strPort = "0"
+                rootNode.Nodes(0).Text = "Local " + strPort + " [" + Replace(Com.portSettings, ":" + strPort, "") + "]"
                 rootNode.Nodes(0).Nodes(0).Text = "Port status: Created"
             Else
-                rootNode.Nodes(0).Text = "Local " + str + " [" + Replace(Com.portSettings, ":" + str, "") + "]"
-                If isComIn(str, comsInSys) Then
+                rootNode.Nodes(0).Text = "Local " + strPort + " [" + Replace(Com.portSettings, ":" + strPort, "") + "]"
+                If isComIn(strPort, comsInSys) Then
                     rootNode.Nodes(0).Nodes(0).Text = "Port status: Created"
                 Else
                     rootNode.Nodes(0).Nodes(0).Text = "Port status: Not Created"

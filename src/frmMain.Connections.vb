@@ -43,7 +43,6 @@ Partial Public Class frmMain
                 ' The root node is added to the tree before the service replies and is removed
                 ' again on failure.
                 strConnName = txtCreate.Text.Trim
-                tnComNode = New TreeNode
                 If chkVsp.Checked = False Then
                     'Not use VSP, it's real connection.
                     tnComNode = tnRootNode.Nodes.Add("Local " & cboCom.Text & " [Real: " & cboBaud.Text & "," & _
@@ -120,7 +119,7 @@ Partial Public Class frmMain
                     strConnKey = "Client"
                     tnRootNode.Tag = "Client"
                     strNetSettings = ""
-                    Dim tnClientNode As New TreeNode
+                    Dim tnClientNode As TreeNode
                     'Get the 'idlist' items
                     If lvIpList.Items.Count > 0 Then
                         ' The counter starts at 0 connected out of the number of listed hosts.
@@ -305,7 +304,7 @@ Partial Public Class frmMain
                 strConnName = txtUpdate.Text.Trim
                 ' SelectedNode must be set; at level 0, the root, nothing is sent.
                 Dim intLevel As Int16 = tv.SelectedNode.Level
-                Dim tnSelectedNode As New TreeNode
+                Dim tnSelectedNode As TreeNode
                 Dim strOldConnKey As String = ""
                 Dim strOldPort As String = ""
                 Dim strResult As String

@@ -33,13 +33,9 @@ Partial Public Class frmMain
         Dim StrTmp() As String
         thisCom.ConnectionType = "UDP"
 
-        Dim netArgs As String = cPort.netSettings
-        Dim protocolArgs As String = cPort.protocolSettings
-        Dim proxyArgs As String = cPort.proxySettings
-
         ' UDP network text is "remote host:remote port:local port". DisableNagle is always False
         ' for UDP.
-        StrTmp = Split(netArgs, ":")
+        StrTmp = Split(cPort.netSettings, ":")
         If StrTmp.Length > 1 Then
 
             thisCom.RemoteHost = StrTmp(0)
@@ -51,7 +47,7 @@ Partial Public Class frmMain
 
         ' Fields are protocol, pause, access right and pause type. The numeric ones convert
         ' implicitly to Short, and non-numeric text throws.
-        StrTmp = Split(protocolArgs, ":")
+        StrTmp = Split(cPort.protocolSettings, ":")
         If StrTmp.Length > 1 Then
 
             thisCom.Protocol = StrTmp(0)
@@ -166,11 +162,8 @@ Partial Public Class frmMain
     Private Sub GetComSettings(ByVal thisCom As clsCom, ByVal cPort As vCom)
 
         Dim StrTmp() As String
-        Dim portArgs As String = cPort.portSettings
-        Dim securityArgs As String = cPort.securitySettings
-        Dim signLines As String = cPort.signLines
 
-        StrTmp = Split(portArgs, ":")
+        StrTmp = Split(cPort.portSettings, ":")
         If StrTmp.Length > 1 Then
 
             ' The port kind is matched case-insensitively. Any other kind leaves isVirtual at its
@@ -178,7 +171,7 @@ Partial Public Class frmMain
             If StrTmp(0).ToLower = "real" Then
                 thisCom.isVirtual = False
 
-                If StrTmp.Length > 1 Then thisCom.Name = StrTmp(1)
+                thisCom.Name = StrTmp(1)
 
                 If StrTmp.Length > 2 Then
 
@@ -187,22 +180,20 @@ Partial Public Class frmMain
                     ' nothing.
                     If lineSettings.Length > 1 Then
                         thisCom.BaudRate = lineSettings(0)
-                        If lineSettings.Length > 1 Then
-                            ' An unknown parity letter leaves Parity as it was (empty by default),
-                            ' while an unknown or missing flow letter falls back to "None".
-                            Select Case lineSettings(1)
-                                Case "N"
-                                    thisCom.Parity = "No parity"
-                                Case "O"
-                                    thisCom.Parity = "Odd"
-                                Case "E"
-                                    thisCom.Parity = "Even"
-                                Case "M"
-                                    thisCom.Parity = "Mark"
-                                Case "S"
-                                    thisCom.Parity = "Space"
-                            End Select
-                        End If
+                        ' An unknown parity letter leaves Parity as it was (empty by default),
+                        ' while an unknown or missing flow letter falls back to "None".
+                        Select Case lineSettings(1)
+                            Case "N"
+                                thisCom.Parity = "No parity"
+                            Case "O"
+                                thisCom.Parity = "Odd"
+                            Case "E"
+                                thisCom.Parity = "Even"
+                            Case "M"
+                                thisCom.Parity = "Mark"
+                            Case "S"
+                                thisCom.Parity = "Space"
+                        End Select
                         If lineSettings.Length > 2 Then thisCom.DataBits = lineSettings(2)
                         If lineSettings.Length > 3 Then thisCom.StopBits = lineSettings(3)
                         If lineSettings.Length > 4 Then
@@ -222,23 +213,23 @@ Partial Public Class frmMain
                 End If
 
                 ' Any value other than "0" turns baud emulation on, including an empty field.
-                If StrTmp.Length > 3 Then thisCom.isBaudEmulation = IIf(StrTmp(3) = "0", False, True)
+                If StrTmp.Length > 3 Then thisCom.isBaudEmulation = StrTmp(3) <> "0"
 
             ElseIf StrTmp(0).ToLower = "virtual" Then
                 thisCom.isVirtual = True
 
-                If StrTmp.Length > 1 Then thisCom.Name = StrTmp(1)
+                thisCom.Name = StrTmp(1)
 
                 ' Virtual ports have no serial line settings, so the emulation flag sits in the
                 ' third field.
-                If StrTmp.Length > 2 Then thisCom.isBaudEmulation = IIf(StrTmp(2) = "0", False, True)
+                If StrTmp.Length > 2 Then thisCom.isBaudEmulation = StrTmp(2) <> "0"
             End If
 
         End If
 
         ' Six signal line values, in the order DSR, CTS, CD for set 0 and then set 1. Set 2 keeps
         ' its default of 1.
-        StrTmp = Split(signLines, ":")
+        StrTmp = Split(cPort.signLines, ":")
         If StrTmp.Length > 1 Then
 
             thisCom.DSR0 = StrTmp(0)
@@ -250,7 +241,7 @@ Partial Public Class frmMain
 
         End If
 
-        StrTmp = Split(securityArgs, ":")
+        StrTmp = Split(cPort.securitySettings, ":")
         If StrTmp.Length > 1 Then
             thisCom.CryptDLL = StrTmp(0)
             Dim auth() As String = Split(StrTmp(1), "^")
@@ -270,7 +261,7 @@ Partial Public Class frmMain
             Dim strPort As String = Split(com.portSettings, ":")(1)
             Dim StrTmp() As String
             Dim newNode As TreeNode
-            Dim subNode As New TreeNode
+            Dim subNode As TreeNode
 
             newNode = rootNode.Nodes.Add(com.regMainKey)
 

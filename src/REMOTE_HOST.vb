@@ -1,5 +1,3 @@
-Imports System.Security.Permissions
-
 ''' <summary>
 ''' Value type, so assigning or passing it copies every field.
 ''' </summary>

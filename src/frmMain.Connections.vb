@@ -1,5 +1,3 @@
-Imports VB = Microsoft.VisualBasic
-Imports Microsoft.Win32
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 #Region "Button Click"

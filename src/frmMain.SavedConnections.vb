@@ -1,9 +1,7 @@
-Imports System
-
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-#Region "Local Variables"
+#Region "Saved settings"
 
     ''' <summary>
     ''' Raw saved settings of one redirected port, kept as colon-separated strings and parsed only

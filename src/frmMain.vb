@@ -1,7 +1,5 @@
 Imports System.IO.Ports
 Imports Microsoft.Win32
-Imports System.Net.Sockets
-Imports System.Threading
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmMain

@@ -1,5 +1,3 @@
-Imports System
-
 ''' <summary>
 ''' UDP port settings on top of the shared serial settings in clsCom.
 ''' </summary>

@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports System.ComponentModel
-
 Partial Class frmMain
     Inherits System.Windows.Forms.Form
 

@@ -459,12 +459,12 @@ Partial Public Class frmMain
                     StrTmp = Split(Com.protocolSettings, ":")
                     If StrTmp.Length > 1 Then
                         rootNode.Nodes(3).Text = "Protocol: " & StrTmp(0)
+                        ' The second protocol field decides the shown server state: "1" shows
+                        ' Disconnected, and anything else shows Listening.
+                        rootNode.Nodes(2).Text = "Net status: " & IIf(StrTmp(1) = "1", "Disconnected", "Listening")
                     Else
                         rootNode.Nodes(3).Text = "Protocol: Unknown"
                     End If
-                    ' The second protocol field decides the shown server state: "1" shows
-                    ' Disconnected, and anything else shows Listening.
-                    If StrTmp.Length > 1 Then rootNode.Nodes(2).Text = "Net status: " & IIf(StrTmp(1) = "1", "Disconnected", "Listening")
 
                     If StrTmp.Length > 2 Then
                         rootNode.Nodes(4).Text = "Maximum client connections: " & StrTmp(2)
